@@ -470,7 +470,7 @@ Partial Public Class HSEdbDataSet
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub AddAreeComuniRow(ByVal row As AreeComuniRow)
+        Public Overloads Sub AddAreeComuniRow(ByVal row As AreeComuniRow)
             Me.Rows.Add(row)
         End Sub
         

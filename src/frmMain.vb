@@ -235,17 +235,17 @@ Public Class frmMain
         ' Immagino correlazione indici lingue ..
         initConfBindingSource.Position = initConfBindingSource.Find("ID", 5)
         myRow = initConfBindingSource.Current
-        icoTmp = New Icon(My.Application.Info.DirectoryPath & "\resources\" & myRow.Item("Parametro"))
+        icoTmp = New Icon(My.Application.Info.DirectoryPath & "\resources\" & myRow.Item("Parametro").ToString)
         imgTmp = icoTmp.ToBitmap
         tsmLingua1.Image = imgTmp
         initConfBindingSource.Position = initConfBindingSource.Find("ID", 6)
         myRow = initConfBindingSource.Current
-        icoTmp = New Icon(My.Application.Info.DirectoryPath & "\resources\" & myRow.Item("Parametro"))
+        icoTmp = New Icon(My.Application.Info.DirectoryPath & "\resources\" & myRow.Item("Parametro").ToString)
         imgTmp = icoTmp.ToBitmap
         tsmLingua2.Image = imgTmp
         initConfBindingSource.Position = initConfBindingSource.Find("ID", 7)
         myRow = initConfBindingSource.Current
-        icoTmp = New Icon(My.Application.Info.DirectoryPath & "\resources\" & myRow.Item("Parametro"))
+        icoTmp = New Icon(My.Application.Info.DirectoryPath & "\resources\" & myRow.Item("Parametro").ToString)
         imgTmp = icoTmp.ToBitmap
         tsmLingua3.Image = imgTmp
 

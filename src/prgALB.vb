@@ -205,11 +205,8 @@ Module prgALB
                                     .Parity = IO.Ports.Parity.None
                                     .DataBits = 8
                                     .RtsEnable = False
-                                    .ReceivedBytesThreshold = 1
-                                    .ParityReplace = &H3F
                                     .Handshake = IO.Ports.Handshake.None
                                     .DtrEnable = False
-                                    .DiscardNull = False
                                     .Handshake = IO.Ports.Handshake.None
                                     .Open()
                                 End With

@@ -1,0 +1,126 @@
+Imports System.Reflection
+Imports System.Threading
+Imports Microsoft.Win32
+Imports Mono.Data.Sqlite
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' Runs the program's forms on one thread with its own message loop, as the program does, and
+''' lets a test act on them from outside while modal dialogs are open.
+''' </summary>
+Public Module Ui
+    Private pump As Control
+
+    Sub New()
+        Dim ready As New ManualResetEvent(False)
+        Dim t As New Thread(Sub()
+                                pump = New Control()
+                                pump.CreateControl()
+                                ready.Set()
+                                Application.Run()
+                            End Sub)
+        t.IsBackground = True
+        t.SetApartmentState(ApartmentState.STA)
+        t.Start()
+        ready.WaitOne()
+    End Sub
+
+    ''' <summary>The program's default form instances (they belong to the UI thread).</summary>
+    Public ReadOnly Property Forms As TORVITIA.My.MyProject.MyForms
+        Get
+            Return TORVITIA.My.MyProject.Forms
+        End Get
+    End Property
+
+    Public Function Run(Of T)(f As Func(Of T)) As T
+        Return CType(pump.Invoke(f), T)
+    End Function
+
+    Public Sub Run(a As Action)
+        pump.Invoke(a)
+    End Sub
+
+    ''' <summary>Starts an action that may open a modal dialog, without waiting for it.</summary>
+    Public Sub Post(a As Action)
+        pump.BeginInvoke(a)
+    End Sub
+
+    Public Sub WaitFor(cond As Func(Of Boolean), what As String, Optional seconds As Integer = 30)
+        Dim sw = Stopwatch.StartNew()
+        Do Until Run(cond)
+            If sw.Elapsed.TotalSeconds > seconds Then Throw New TimeoutException("Waited for " & what)
+            Thread.Sleep(50)
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Waits for the program's message box, presses its first button (Yes/OK) or its second one,
+    ''' and returns the text it showed.
+    ''' </summary>
+    Public Function Answer(Optional yes As Boolean = True) As String
+        WaitFor(Function() Forms.frmMsgBox.Visible, "the message box")
+        Return Run(Function()
+                       Dim box = Forms.frmMsgBox
+                       Dim text = box.lblText.Text
+                       If yes Then box.btnOK.PerformClick() Else box.btnCancel.PerformClick()
+                       Return text
+                   End Function)
+    End Function
+
+    ''' <summary>Raises Click on any control, as a mouse click does (picture boxes have no PerformClick).</summary>
+    Public Sub Click(c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+End Module
+
+''' <summary>The database beside the program, made anew from the shipped SQL text.</summary>
+Public Module Db
+    Public ReadOnly Folder As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "resources")
+    Public ReadOnly File As String = IO.Path.Combine(Folder, "HSEdb.mdb")
+
+    Public Sub Reset()
+        SqliteConnection.ClearAllPools()
+        If IO.File.Exists(File) Then IO.File.Delete(File)
+        Exec(IO.File.ReadAllText(IO.Path.Combine(Folder, "HSEdb.sql")))
+    End Sub
+
+    Public Function Exec(sql As String) As Integer
+        Using c As New SqliteConnection("Data Source=" & File)
+            c.Open()
+            Using cmd = c.CreateCommand()
+                cmd.CommandText = sql
+                Return cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Function
+
+    Public Function Scalar(sql As String) As Object
+        Using c As New SqliteConnection("Data Source=" & File)
+            c.Open()
+            Using cmd = c.CreateCommand()
+                cmd.CommandText = sql
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+End Module
+
+''' <summary>The licence value that frmMaster's activation writes; a test writes it itself and removes it.</summary>
+Public Module Licence
+    Private Const KEY As String = "Software\TORVITIA"
+
+    Public Sub Write(plantCode As Integer)
+        Using k = Registry.CurrentUser.CreateSubKey(KEY)
+            k.SetValue("License", CStr(plantCode))
+        End Using
+    End Sub
+
+    Public Sub Remove()
+        Using k = Registry.CurrentUser.CreateSubKey(KEY)
+            For Each n In k.GetValueNames()
+                k.DeleteValue(n)
+            Next
+        End Using
+    End Sub
+End Module
