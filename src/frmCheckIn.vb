@@ -34,6 +34,8 @@ Public Class frmCheckIn
 
         bLocked = True
 
+        lblTitle.Text = frmMain.getLanguageText(7, 255)
+        btnCheckIn.Text = frmMain.getLanguageText(7, 255)
         lblCognome.Text = frmMain.getLanguageText(92, 255)
         lblNome.Text = frmMain.getLanguageText(93, 255)
         btnAnagrafica.Text = frmMain.getLanguageText(87, 255)
@@ -244,7 +246,7 @@ Public Class frmCheckIn
 
         If Not frmMain.licenseActive Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(118, 255) & " " & frmMain.getLanguageText(119, 255), 1, 9, frmMain.getLanguageText(25, 255), Me, "OK", "", "") : Exit Sub
         If idxAnagrafica = -1 Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(156, 255), 1, 0, frmMain.getLanguageText(25, 255), Me, "OK", "", "") : Exit Sub
-        If cmbRoom.SelectedIndex < 0 Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(202, 255), 1, 0, frmMain.getLanguageText(25, 255), Me, "OK", "", "") : Exit Sub
+        If cmbRoom.SelectedIndex < 0 Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(11, 255), 1, 0, frmMain.getLanguageText(25, 255), Me, "OK", "", "") : Exit Sub
 
         CardInfo = retrieveCardData(cardWords)
         If CardInfo.type = CardType.cateringCard Then

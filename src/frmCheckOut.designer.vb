@@ -620,7 +620,6 @@ Partial Class frmCheckOut
         '
         Me.AccessiBindingSource.DataMember = "Accessi"
         Me.AccessiBindingSource.DataSource = Me.HSEdbDataSet
-        Me.AccessiBindingSource.Sort = "IDAccScalare"
         '
         'HSEdbDataSet
         '
@@ -635,7 +634,6 @@ Partial Class frmCheckOut
         '
         Me.AreeComuniBindingSource.DataMember = "AreeComuni"
         Me.AreeComuniBindingSource.DataSource = Me.HSEdbDataSet
-        Me.AreeComuniBindingSource.Sort = "IDAreaCom"
         '
         'AreeComuniTableAdapter
         '
@@ -716,8 +714,10 @@ Partial Class frmCheckOut
         CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AccessiBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AccessiBindingSource.Sort = "IDAccScalare"
         CType(Me.HSEdbDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AreeComuniBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AreeComuniBindingSource.Sort = "IDAreaCom"
         CType(Me.pbxClose, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pbxMaximize, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)

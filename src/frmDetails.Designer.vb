@@ -304,13 +304,11 @@ Partial Class frmDetails
         '
         Me.AreeComuniBindingSource.DataMember = "AreeComuni"
         Me.AreeComuniBindingSource.DataSource = Me.HSEdbDataSet
-        Me.AreeComuniBindingSource.Sort = "IDAreaCom"
         '
         'AccessiBindingSource
         '
         Me.AccessiBindingSource.DataMember = "Accessi"
         Me.AccessiBindingSource.DataSource = Me.HSEdbDataSet
-        Me.AccessiBindingSource.Sort = "IDAccScalare"
         '
         'AreeComuniTableAdapter
         '
@@ -1127,7 +1125,9 @@ Partial Class frmDetails
         CType(Me.HSEdbDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TipoCarteBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AreeComuniBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AreeComuniBindingSource.Sort = "IDAreaCom"
         CType(Me.AccessiBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AccessiBindingSource.Sort = "IDAccScalare"
         Me.Panel1.ResumeLayout(False)
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.pBoxCard, System.ComponentModel.ISupportInitialize).EndInit()

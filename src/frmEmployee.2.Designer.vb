@@ -526,7 +526,6 @@ Partial Class frmEmployee
         '
         Me.AreeComuniBindingSource.DataMember = "AreeComuni"
         Me.AreeComuniBindingSource.DataSource = Me.HSEdbDataSet
-        Me.AreeComuniBindingSource.Sort = "IDAreaCom"
         '
         'AreeComuniTableAdapter
         '
@@ -536,7 +535,6 @@ Partial Class frmEmployee
         '
         Me.AccessiBindingSource.DataMember = "Accessi"
         Me.AccessiBindingSource.DataSource = Me.HSEdbDataSet
-        Me.AccessiBindingSource.Sort = "IDAccScalare"
         '
         'pnlWait
         '
@@ -1626,7 +1624,9 @@ Partial Class frmEmployee
         CType(Me.pBoxCard, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.TipoCarteBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AreeComuniBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AreeComuniBindingSource.Sort = "IDAreaCom"
         CType(Me.AccessiBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AccessiBindingSource.Sort = "IDAccScalare"
         Me.pnlWait.ResumeLayout(False)
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.dgvEmployee, System.ComponentModel.ISupportInitialize).EndInit()

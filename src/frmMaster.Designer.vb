@@ -303,7 +303,6 @@ Partial Class frmMaster
         '
         Me.CamereBindingSource.DataMember = "Camere"
         Me.CamereBindingSource.DataSource = Me.HSEdbDataSet
-        Me.CamereBindingSource.Sort = "codStanza"
         '
         'HSEdbDataSet
         '
@@ -336,7 +335,6 @@ Partial Class frmMaster
         Me.AreeComuniBindingSource.DataMember = "AreeComuni"
         Me.AreeComuniBindingSource.DataSource = Me.HSEdbDataSet
         Me.AreeComuniBindingSource.Filter = "nome <> ''"
-        Me.AreeComuniBindingSource.Sort = "IDAreaCom"
         '
         'cmbAccessoM
         '
@@ -358,7 +356,6 @@ Partial Class frmMaster
         Me.AccessiBindingSource.DataMember = "Accessi"
         Me.AccessiBindingSource.DataSource = Me.HSEdbDataSet
         Me.AccessiBindingSource.Filter = "usato = true"
-        Me.AccessiBindingSource.Sort = "IDAccScalare"
         '
         'lblLuceCameraM
         '
@@ -648,10 +645,13 @@ Partial Class frmMaster
         Me.TransparencyKey = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         CType(Me.pboxStatus, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CamereBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.CamereBindingSource.Sort = "codStanza"
         CType(Me.HSEdbDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AreeTotaliBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AreeComuniBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AreeComuniBindingSource.Sort = "IDAreaCom"
         CType(Me.AccessiBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AccessiBindingSource.Sort = "IDAccScalare"
         CType(Me.numCortesiaM, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.numSerraturaM, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.numLuceCameraM, System.ComponentModel.ISupportInitialize).EndInit()

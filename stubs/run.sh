@@ -31,7 +31,7 @@ if [ ! -f "$out/TORVITIA.exe" ] || [ -n "$(find "$root/src" "$root/stubs" -newer
     \( -name '*.vb' -o -name '*.vbproj' -o -name '*.resx' \) -not -path '*/obj/*' -not -path '*/bin/*' | head -1)" ]; then
   dotnet build "$root/src" -nologo -v q
 fi
-if [ ! -f "$dev" ] || [ -n "$(find "$root/stubs/ScrAlb" -newer "$dev" -name '*.vb*' | head -1)" ]; then
+if [ ! -f "$dev" ] || [ -n "$(find "$root/stubs/ScrAlb" -maxdepth 1 -newer "$dev" -name '*.vb*' | head -1)" ]; then
   dotnet build "$root/stubs/ScrAlb" -nologo -v q
 fi
 

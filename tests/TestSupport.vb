@@ -1,5 +1,6 @@
 Imports System.Reflection
 Imports System.Threading
+Imports System.Collections
 Imports Microsoft.Win32
 Imports Mono.Data.Sqlite
 
@@ -9,25 +10,40 @@ Imports Mono.Data.Sqlite
 ''' Runs the program's forms on one thread with its own message loop, as the program does, and
 ''' lets a test act on them from outside while modal dialogs are open.
 ''' </summary>
-Public Module Ui
-    Private pump As Control
+Friend Module Ui
+    Private ReadOnly pumpLock As New Object
+    Private pumpControl As Control
+    ''' <summary>Exceptions the program's code let out on the UI thread.</summary>
+    Public ReadOnly errors As New Concurrent.ConcurrentQueue(Of Exception)
 
-    Sub New()
-        Dim ready As New ManualResetEvent(False)
-        Dim t As New Thread(Sub()
-                                pump = New Control()
-                                pump.CreateControl()
-                                ready.Set()
-                                Application.Run()
-                            End Sub)
-        t.IsBackground = True
-        t.SetApartmentState(ApartmentState.STA)
-        t.Start()
-        ready.WaitOne()
-    End Sub
+    ''' <summary>
+    ''' A control of the UI thread, made on first use (not in a shared constructor: the new thread
+    ''' would wait for that constructor to end).
+    ''' </summary>
+    Private Function pump() As Control
+        SyncLock pumpLock
+            If pumpControl Is Nothing Then
+                Dim ready As New ManualResetEvent(False)
+                Dim created As Control = Nothing
+                Dim t As New Thread(Sub()
+                                        AddHandler Application.ThreadException, Sub(sender, e) errors.Enqueue(e.Exception)
+                                        created = New Control()
+                                        Dim handle = created.Handle
+                                        ready.Set()
+                                        Application.Run()
+                                    End Sub)
+                t.IsBackground = True
+                t.SetApartmentState(ApartmentState.STA)
+                t.Start()
+                ready.WaitOne()
+                pumpControl = created
+            End If
+            Return pumpControl
+        End SyncLock
+    End Function
 
     ''' <summary>The program's default form instances (they belong to the UI thread).</summary>
-    Public ReadOnly Property Forms As TORVITIA.My.MyProject.MyForms
+    Friend ReadOnly Property Forms As TORVITIA.My.MyProject.MyForms
         Get
             Return TORVITIA.My.MyProject.Forms
         End Get
@@ -49,6 +65,7 @@ Public Module Ui
     Public Sub WaitFor(cond As Func(Of Boolean), what As String, Optional seconds As Integer = 30)
         Dim sw = Stopwatch.StartNew()
         Do Until Run(cond)
+            If Not errors.IsEmpty Then Throw New Exception("The program failed while waiting for " & what, errors.First())
             If sw.Elapsed.TotalSeconds > seconds Then Throw New TimeoutException("Waited for " & what)
             Thread.Sleep(50)
         Loop

@@ -112,8 +112,8 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ' Outside string literals and quoted names: "DELETE * FROM" and "DELETE * FROM(t)" lose
-        ' the star and the brackets, "t." goes before columns of "UPDATE t", Yes/No become 1/0.
-        Friend Shared Function JetToSqlite(ByVal sql As String) As String
+        ' the star and the brackets, "UPDATE t" drops the "t." before its columns, Yes/No become 1/0.
+        Private Shared Function JetToSqlite(ByVal sql As String) As String
             Dim parts = Regex.Split(sql, "('(?:[^']|'')*'|""(?:[^""]|"""")*""|\[[^\]]*\]|`[^`]*`)")
             Dim table = Regex.Match(parts(0), "^\s*UPDATE\s+(\w+)\s", RegexOptions.IgnoreCase).Groups(1).Value
             For i = 0 To parts.Length - 1 Step 2

@@ -11,7 +11,6 @@
 ' prgALB.calcolaCRC over the payload.
 Imports System.Globalization
 Imports System.IO
-Imports System.Text
 
 Module ScrAlb
     Private cardFile As String

@@ -109,8 +109,9 @@ Namespace System.Management
 
     Friend Module WmiDati
         ''' <summary>
-        ''' Win32_PnpEntity: one FTDI "USB Serial Port (COMn)" per COMn in the working folder.
-        ''' Win32_OperatingSystem: this machine's system. Any other class has no instances.
+        ''' Win32_PnpEntity: a "USB Serial Port (COMn)" for each COMn in the working folder, whatever
+        ''' the query's condition. Win32_OperatingSystem: the system's word size (no serial number
+        ''' here, so frmAbout keeps "Unknown"). Any other class has no instances.
         ''' </summary>
         Friend Function Istanze(ByVal classe As String) As List(Of ManagementObject)
             Dim lista As New List(Of ManagementObject)
@@ -118,23 +119,18 @@ Namespace System.Management
                 Case "win32_pnpentity"
                     Dim porte As New List(Of Integer)
                     For Each f As String In Directory.GetFileSystemEntries(Directory.GetCurrentDirectory())
-                        Dim m As Match = Regex.Match(Path.GetFileName(f), "^COM(\d+)$", RegexOptions.IgnoreCase)
+                        Dim m As Match = Regex.Match(Path.GetFileName(f), "^COM(\d+)$")
                         If m.Success Then porte.Add(Integer.Parse(m.Groups(1).Value))
                     Next
                     porte.Sort()
                     For Each n As Integer In porte
                         Dim mo As New ManagementObject
-                        mo.Add("Caption", "USB Serial Port (COM" & n & ")")
                         mo.Add("Name", "USB Serial Port (COM" & n & ")")
-                        mo.Add("Manufacturer", "FTDI")
                         lista.Add(mo)
                     Next
                 Case "win32_operatingsystem"
                     Dim mo As New ManagementObject
-                    mo.Add("Caption", Environment.OSVersion.VersionString)
-                    mo.Add("Version", Environment.OSVersion.Version.ToString())
                     mo.Add("OSArchitecture", If(Environment.Is64BitOperatingSystem, "64-bit", "32-bit"))
-                    mo.Add("SerialNumber", If(File.Exists("/etc/machine-id"), File.ReadAllText("/etc/machine-id").Trim(), ""))
                     lista.Add(mo)
             End Select
             Return lista
