@@ -51,13 +51,7 @@ cleanup() {
 trap cleanup EXIT
 trap 'exit 1' INT TERM HUP
 
-# Mono's SerialPort sets the modem lines, which a pseudo-terminal refuses: map that call to a
-# harmless one in a copy of Mono's config.
-monocfg=/etc/mono/config
-prefix="$(dirname "$(dirname "$(readlink -f "$(command -v mono)")")")"
-[ -f "$prefix/etc/mono/config" ] && monocfg="$prefix/etc/mono/config"
-sed 's|^\([[:space:]]*\)<dllmap dll="MonoPosixHelper".*|\1<dllmap dll="MonoPosixHelper" target="libMonoPosixHelper.so" os="!windows"><dllentry dll="libMonoPosixHelper.so" name="set_signal" target="discard_buffer"/></dllmap>|' \
-  "$monocfg" > "$tmp/mono.config"
+"$root/stubs/monoconfig.sh" "$tmp/mono.config"
 
 rm -f "$out/$port"
 socat "pty,raw,echo=0,link=$out/$port" "pty,raw,echo=0,link=$tmp/scralb" &

@@ -32,6 +32,15 @@ Public Module Program
         Ui.Post(Sub() Ui.Click(Forms.frmLogin.pbxUser))
     End Sub
 
+    ''' <summary>Fresh start with the programmer configured on the stand-in's port, logged in as admin.</summary>
+    Public Sub StartWithProgrammer(Optional ByVal prepare As Action = Nothing)
+        Device.Start()
+        StartAsAdmin(Sub()
+                         Db.Exec("UPDATE InitConf SET Parametro = '" & Device.Port & "' WHERE ID = 9")
+                         If prepare IsNot Nothing Then prepare()
+                     End Sub)
+    End Sub
+
     ''' <summary>Fresh start, logged in with the first-run account (level 9).</summary>
     Public Sub StartAsAdmin(Optional ByVal prepare As Action = Nothing)
         StartFresh(prepare)

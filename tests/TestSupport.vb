@@ -94,16 +94,16 @@ End Module
 ''' <summary>The database beside the program, made anew from the shipped SQL text.</summary>
 Public Module Db
     Public ReadOnly Folder As String = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "resources")
-    Public ReadOnly File As String = IO.Path.Combine(Folder, "HSEdb.mdb")
+    Public ReadOnly FilePath As String = IO.Path.Combine(Folder, "HSEdb.mdb")
 
     Public Sub Reset()
         SqliteConnection.ClearAllPools()
-        If IO.File.Exists(File) Then IO.File.Delete(File)
+        If IO.File.Exists(FilePath) Then IO.File.Delete(FilePath)
         Exec(IO.File.ReadAllText(IO.Path.Combine(Folder, "HSEdb.sql")))
     End Sub
 
     Public Function Exec(sql As String) As Integer
-        Using c As New SqliteConnection("Data Source=" & File)
+        Using c As New SqliteConnection("Data Source=" & FilePath)
             c.Open()
             Using cmd = c.CreateCommand()
                 cmd.CommandText = sql
@@ -113,7 +113,7 @@ Public Module Db
     End Function
 
     Public Function Scalar(sql As String) As Object
-        Using c As New SqliteConnection("Data Source=" & File)
+        Using c As New SqliteConnection("Data Source=" & FilePath)
             c.Open()
             Using cmd = c.CreateCommand()
                 cmd.CommandText = sql

@@ -2,5 +2,8 @@
 # The test command: builds the program, its stand-ins and the tests, and runs them under Mono.
 set -euo pipefail
 cd "$(dirname "$0")/.."
-export MONO_IOMAP=all
+tmp="$(mktemp -d)"
+trap 'rm -rf "$tmp"' EXIT
+stubs/monoconfig.sh "$tmp/mono.config"
+export MONO_CONFIG="$tmp/mono.config" MONO_IOMAP=all
 dotnet test tests/TORVITIA.Tests.vbproj "$@"
