@@ -671,7 +671,6 @@ Partial Class frmCheckIn
         '
         Me.AreeComuniBindingSource.DataMember = "AreeComuni"
         Me.AreeComuniBindingSource.DataSource = Me.HSEdbDataSet
-        Me.AreeComuniBindingSource.Sort = "IDAreaCom"
         '
         'AreeComuniTableAdapter
         '
@@ -681,7 +680,6 @@ Partial Class frmCheckIn
         '
         Me.AreeGhostBindingSource.DataMember = "AreeGhost"
         Me.AreeGhostBindingSource.DataSource = Me.HSEdbDataSet
-        Me.AreeGhostBindingSource.Sort = "IDAreaCom"
         '
         'AreeGhostTableAdapter
         '
@@ -691,7 +689,6 @@ Partial Class frmCheckIn
         '
         Me.AccessiBindingSource.DataMember = "Accessi"
         Me.AccessiBindingSource.DataSource = Me.HSEdbDataSet
-        Me.AccessiBindingSource.Sort = "IDAccScalare"
         '
         'AccessiTableAdapter
         '
@@ -747,8 +744,11 @@ Partial Class frmCheckIn
         CType(Me.pbxMaximize, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.HSEdbDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AreeComuniBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AreeComuniBindingSource.Sort = "IDAreaCom"
         CType(Me.AreeGhostBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AreeGhostBindingSource.Sort = "IDAreaCom"
         CType(Me.AccessiBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AccessiBindingSource.Sort = "IDAccScalare"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

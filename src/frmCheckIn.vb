@@ -30,8 +30,6 @@ Public Class frmCheckIn
     Private bLocked As Boolean
 
     Private Sub frmCheckIn_Load(sender As Object, e As System.EventArgs) Handles MyBase.Load
-        Dim i As Integer
-
         bLocked = True
 
         lblTitle.Text = frmMain.getLanguageText(7, 255)
@@ -70,10 +68,6 @@ Public Class frmCheckIn
         dtpDataInizio.Value = Today
         dtpDataFine.Value = Today.AddDays(1)
         nudNotti.Value = 1
-
-        For i = 0 To 34
-            sDati(i) = "00000000"
-        Next
 
         bLocked = False
     End Sub

@@ -645,8 +645,8 @@ Partial Class frmMaster
         Me.TransparencyKey = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(0, Byte), Integer))
         CType(Me.pboxStatus, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.CamereBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.CamereBindingSource.Sort = "codStanza"
         CType(Me.HSEdbDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.CamereBindingSource.Sort = "codStanza"
         CType(Me.AreeTotaliBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AreeComuniBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.AreeComuniBindingSource.Sort = "IDAreaCom"

@@ -9,6 +9,8 @@ Friend Module Device
     Private ReadOnly Base As String = AppDomain.CurrentDomain.BaseDirectory
     Public ReadOnly CardFile As String = Path.Combine(Base, "card.txt")
     Public ReadOnly PassagesFile As String = Path.Combine(Base, "passages.txt")
+    ''' <summary>What the stand-in printed: "&lt; " and each command received, "&gt; " and each reply.</summary>
+    Public ReadOnly Log As New Collections.Concurrent.ConcurrentQueue(Of String)
     Private socat As Process
     Private scralb As Process
 
@@ -29,6 +31,7 @@ Friend Module Device
         psi.UseShellExecute = False
         psi.RedirectStandardOutput = True
         scralb = Process.Start(psi)
+        AddHandler scralb.OutputDataReceived, Sub(sender, e) If e.Data IsNot Nothing Then Log.Enqueue(e.Data)
         scralb.BeginOutputReadLine()
         AddHandler AppDomain.CurrentDomain.ProcessExit, Sub()
                                                             Try

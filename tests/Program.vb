@@ -7,16 +7,16 @@ Public Module Program
     End Function
 
     ''' <summary>
-    ''' A new database and a new main window: frmMain_Load asks for the port (first run) and shows
-    ''' the login dialog.
+    ''' A new database (the present one with newDb False) and a new main window: frmMain_Load asks
+    ''' for the port (first run) and shows the login dialog.
     ''' </summary>
-    Public Sub StartFresh(Optional ByVal prepare As Action = Nothing)
+    Public Sub StartFresh(Optional ByVal prepare As Action = Nothing, Optional ByVal newDb As Boolean = True)
         Ui.Run(Sub()
                    If Forms.frmLogin.Visible Then Forms.frmLogin.Hide()
                    Forms.frmMain = Nothing
                    Forms.frmLogin = Nothing
                End Sub)
-        Db.Reset()
+        If newDb Then Db.Reset()
         If prepare IsNot Nothing Then prepare()
         Ui.Post(Sub() Forms.frmMain.Show())
         If CStr(Db.Scalar("SELECT Parametro FROM InitConf WHERE ID = 9")) = "" Then Ui.Answer()

@@ -1,0 +1,84 @@
+Imports System.Reflection
+
+''' <summary>J15 guest registry (frmAnagrafica).</summary>
+Public Class RegistryTests
+
+    Private Shared Function Guest(column As String) As Object
+        Return Db.Scalar("SELECT " & column & " FROM Anagrafica")
+    End Function
+
+    Private Shared Sub OpenFromMain()
+        Ui.Post(Sub() Forms.frmMain.btnRegistry.PerformClick())
+        Ui.WaitFor(Function() Forms.frmAnagrafica.Visible, "the registry")
+    End Sub
+
+    ''' <summary>Double-clicks the grid's first row with the left button.</summary>
+    Private Shared Sub DoubleClickFirstRow()
+        Ui.Run(Sub()
+                   Dim grid = Forms.frmAnagrafica.dgvAnagrafica
+                   grid.CurrentCell = grid.Rows(0).Cells("Cognome")
+                   Dim r = grid.GetCellDisplayRectangle(grid.CurrentCell.ColumnIndex, 0, False)
+                   GetType(Control).GetMethod("OnMouseDoubleClick", BindingFlags.NonPublic Or BindingFlags.Instance).
+                       Invoke(grid, {New MouseEventArgs(MouseButtons.Left, 2, r.X + 2, r.Y + 2, 0)})
+               End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub NewGuestIsSavedListedModifiedAndDeleted()
+        StartAsAdmin()
+        Ui.Run(Sub() Forms.frmAnagrafica = Nothing)
+        OpenFromMain()
+        Ui.Run(Sub()
+                   Dim f = Forms.frmAnagrafica
+                   Assert.False(f.dgvAnagrafica.Visible)
+                   f.btnNew.PerformClick()
+                   f.txtCognome.Text = "Rossi"
+                   f.txtNome.Text = "Mario"
+                   f.txtLocalita.Text = "Roma"
+                   f.txtEmail.Text = "mario@example.com"
+               End Sub)
+        Ui.Post(Sub() Forms.frmAnagrafica.btnSave.PerformClick())
+        Assert.Contains(Text(18), Ui.Answer())
+        Ui.WaitFor(Function() Forms.frmAnagrafica.dgvAnagrafica.Visible, "the list")
+        Assert.Equal("Roma", Guest("Localita"))
+        Ui.Run(Sub()
+                   Dim grid = Forms.frmAnagrafica.dgvAnagrafica
+                   Assert.Equal(1, grid.RowCount)
+                   Assert.Equal("Mario", grid.Rows(0).Cells("Nome").Value)
+               End Sub)
+
+        DoubleClickFirstRow()
+        Ui.Run(Sub()
+                   Dim f = Forms.frmAnagrafica
+                   Assert.False(f.dgvAnagrafica.Visible)
+                   Assert.Equal("Rossi", f.txtCognome.Text)
+                   Assert.Equal("mario@example.com", f.txtEmail.Text)
+                   f.txtLocalita.Text = "Milano"
+               End Sub)
+        Ui.Post(Sub() Forms.frmAnagrafica.btnSave.PerformClick())
+        Assert.Contains(Text(19), Ui.Answer())
+        Ui.WaitFor(Function() Forms.frmAnagrafica.dgvAnagrafica.Visible, "the list")
+        Assert.Equal(1L, Db.Scalar("SELECT COUNT(*) FROM Anagrafica"))
+        Assert.Equal("Milano", Guest("Localita"))
+        Assert.Equal("Milano", Ui.Run(Function() Forms.frmAnagrafica.dgvAnagrafica.Rows(0).Cells("Localita").Value))
+
+        Ui.Post(Sub() Forms.frmAnagrafica.btnDelete.PerformClick())
+        Assert.Contains("Rossi Mario", Ui.Answer())
+        Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM Anagrafica"))
+        Assert.Equal(0, Ui.Run(Function() Forms.frmAnagrafica.dgvAnagrafica.RowCount))
+    End Sub
+
+    <Fact>
+    Public Sub GuestPickedFromTheStaffFormIsHandedBack()
+        StartAsAdmin(Sub() Db.Exec("INSERT INTO Anagrafica (Cognome, Nome) VALUES ('Bianchi', 'Anna')"))
+        OpenFromMain()
+        Ui.Run(Sub() Ui.Click(Forms.frmAnagrafica.pbxClose))
+
+        Ui.Run(Sub() Forms.frmEmployee.anaRow = Nothing)
+        Ui.Post(Sub() Forms.frmAnagrafica.ShowDialog(Forms.frmEmployee))
+        Ui.WaitFor(Function() Forms.frmAnagrafica.Visible AndAlso Forms.frmAnagrafica.dgvAnagrafica.Visible, "the registry list")
+        DoubleClickFirstRow()
+        Ui.WaitFor(Function() Not Forms.frmAnagrafica.Visible, "the registry to close")
+        Assert.Equal("Bianchi", Ui.Run(Function() Forms.frmEmployee.anaRow.Cells("Cognome").Value))
+    End Sub
+End Class
