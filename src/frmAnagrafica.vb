@@ -47,7 +47,7 @@ Public Class frmAnagrafica
         Me.lblCellulare.Text = frmMain.getLanguageText(103, 255)
         Me.dgvAnagrafica.Columns("Cellulare").HeaderText = frmMain.getLanguageText(103, 255)
         Me.lblEmail.Text = frmMain.getLanguageText(104, 255)
-        Me.dgvAnagrafica.Columns("email").HeaderText = frmMain.getLanguageText(104, 255)
+        Me.dgvAnagrafica.Columns("Email").HeaderText = frmMain.getLanguageText(104, 255)
         '
         Call clearFields()
         '

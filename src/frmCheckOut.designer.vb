@@ -714,8 +714,8 @@ Partial Class frmCheckOut
         CType(Me.PictureBox4, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.PictureBox3, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.AccessiBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.AccessiBindingSource.Sort = "IDAccScalare"
         CType(Me.HSEdbDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.AccessiBindingSource.Sort = "IDAccScalare"
         CType(Me.AreeComuniBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         Me.AreeComuniBindingSource.Sort = "IDAreaCom"
         CType(Me.pbxClose, System.ComponentModel.ISupportInitialize).EndInit()

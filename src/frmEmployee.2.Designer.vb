@@ -1474,7 +1474,6 @@ Partial Class frmEmployee
         Me.btnRemove.Text = "Rimuovi"
         Me.btnRemove.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         Me.btnRemove.UseVisualStyleBackColor = True
-        Me.btnRemove.Visible = False
         '
         'pbxClose
         '

@@ -136,7 +136,7 @@ Partial Public Class frmEmployee
         Me.dgvEmployee.Columns.Item("Nazione").HeaderText = frmMain.getLanguageText(100, 255)
         Me.dgvEmployee.Columns.Item("Telefono").HeaderText = frmMain.getLanguageText(101, 255)
         Me.dgvEmployee.Columns.Item("Cellulare").HeaderText = frmMain.getLanguageText(103, 255)
-        Me.dgvEmployee.Columns.Item("email").HeaderText = frmMain.getLanguageText(104, 255)
+        Me.dgvEmployee.Columns.Item("Email").HeaderText = frmMain.getLanguageText(104, 255)
         Me.dgvEmployee.Columns.Item("DataReg").HeaderText = frmMain.getLanguageText(183, 255)
         Me.dgvEmployee.Columns.Item("InizioV").HeaderText = frmMain.getLanguageText(184, 255)
         Me.dgvEmployee.Columns.Item("FineV").HeaderText = frmMain.getLanguageText(185, 255)

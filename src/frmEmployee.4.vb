@@ -247,6 +247,35 @@ Partial Public Class frmEmployee
 
     End Sub
 
+    Private Sub btnRemove_Click(sender As System.Object, e As System.EventArgs) Handles btnRemove.Click
+        Dim row As DataGridViewRow = dgvEmployee.CurrentRow
+        Dim Cnn As OleDbConnection
+        Dim cmd As New OleDbCommand
+        Dim dsnCarta As String
+
+        If row Is Nothing Then Exit Sub
+        dsnCarta = row.Cells.Item("HexCodice").Value.ToString
+        If CInt(frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(213, 255) & " " & row.Cells.Item("Cognome").Value.ToString & " " & row.Cells.Item("Nome").Value.ToString & " ?", 2, 12, frmMain.getLanguageText(26, 255), Me, frmMain.getLanguageText(38, 255), frmMain.getLanguageText(32, 255), "")) = 2 Then Exit Sub
+
+        Cnn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & My.Application.Info.DirectoryPath & "\resources\HSEdb.mdb';Jet OLEDB:Database Password='<db-password>';")
+        cmd.Parameters.AddWithValue("@hex", dsnCarta)
+        Try
+            Cnn.Open()
+            cmd.Connection = Cnn
+            cmd.CommandText = "DELETE FROM Tessere WHERE hex = ?"
+            cmd.ExecuteNonQuery()
+            cmd.CommandText = "DELETE FROM Login WHERE card = ?"
+            cmd.ExecuteNonQuery()
+            Cnn.Close()
+        Catch ex As Exception
+            frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(24, 255) & " " & ex.Message, 1, 1, frmMain.getLanguageText(17, 255), Me, "", "", "")
+            Cnn.Close()
+            Exit Sub
+        End Try
+        myDB.sqlAddOperation(frmMain.operation.iREMOVEEMPLOYEE, "Type: " & row.Cells.Item("DescrL" & CStr(frmMain.getLanguage())).Value.ToString & " - Card: " & dsnCarta, Me)
+        Me.CardInfoTableAdapter.Fill(Me.HSEdbDataSet.cardInfo)
+    End Sub
+
     Private Sub btnList_Click(sender As System.Object, e As System.EventArgs) Handles btnList.Click
         dgvEmployee.Visible = Not dgvEmployee.Visible
         dgvEmployee.BringToFront()

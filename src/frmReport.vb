@@ -52,10 +52,10 @@ Public Class frmReport
             lblTitle.Text = frmMain.getLanguageText(197, 255)
             lblSubtitle.Text = ""
             btnFilter.Enabled = True
-            dgwOps.Columns("timestamp").HeaderText = frmMain.getLanguageText(55, 255)
-            dgwOps.Columns("user").HeaderText = frmMain.getLanguageText(56, 255)
-            dgwOps.Columns("cardID").HeaderText = frmMain.getLanguageText(57, 255)
-            dgwOps.Columns("note").HeaderText = frmMain.getLanguageText(58, 255)
+            dgwOps.Columns("Timestamp").HeaderText = frmMain.getLanguageText(55, 255)
+            dgwOps.Columns("User").HeaderText = frmMain.getLanguageText(56, 255)
+            dgwOps.Columns("CardID").HeaderText = frmMain.getLanguageText(57, 255)
+            dgwOps.Columns("Note").HeaderText = frmMain.getLanguageText(58, 255)
             ' Only the text column for the current language (1 to 3) stays visible. If the
             ' language value is outside that range, all three columns are hidden.
             For i As Integer = 1 To 3

@@ -85,9 +85,10 @@ Public Class CardJobsTests
         Try
             StartWithProgrammer(Sub()
                                     OccupiedRooms()
-                                    Db.Exec("INSERT INTO Tessere (rifAna, rifCamera, hex, tipo) VALUES (1, 'FFFF', '" & STAFF & "', 2);" &
-                                            "INSERT INTO Login ([user], pwd, card, livAbi) VALUES ('mario.rossi', 'secret1', '" & STAFF & "', 1);")
+                                    Db.Exec("INSERT INTO Tessere (rifAna, rifCamera, hex, tipo) VALUES (1, 'FFFF', '" & STAFF & "', 2);")
                                 End Sub)
+            ' Added once logged in: the first-run account works only while Login is empty.
+            Db.Exec("INSERT INTO Login ([user], pwd, card, livAbi) VALUES ('mario.rossi', 'secret1', '" & STAFF & "', 1);")
             Device.PutCard(GuestCard())
             Ui.WaitFor(Function() Forms.frmMain.btnDetails.Enabled, "the details button")
             Ui.Post(Sub() Forms.frmMain.btnDetails.PerformClick())
@@ -228,10 +229,10 @@ Public Class CardJobsTests
                                     StaffPlant()
                                     Db.Exec("INSERT INTO Anagrafica (ID, Cognome, Nome) VALUES (2, 'Bianchi', 'Anna');" &
                                             "INSERT INTO Tessere (rifAna, rifCamera, hex, tipo, inizioV, fineV) VALUES (1, 'FFFF', '" & STAFF & "', 2, '01/06/2026 - 12', '31/12/2026 - 23');" &
-                                            "INSERT INTO Login ([user], pwd, card, livAbi) VALUES ('mario.rossi', 'secret1', '" & STAFF & "', 2);" &
-                                            "INSERT INTO Tessere (rifAna, rifCamera, hex, tipo) VALUES (2, 'FFFF', 'C3000003', 9);" &
-                                            "INSERT INTO Login ([user], pwd, card, livAbi) VALUES ('anna.bianchi', 'secret2', 'C3000003', 1);")
+                                            "INSERT INTO Tessere (rifAna, rifCamera, hex, tipo) VALUES (2, 'FFFF', 'C3000003', 9);")
                                 End Sub)
+            Db.Exec("INSERT INTO Login ([user], pwd, card, livAbi) VALUES ('mario.rossi', 'secret1', '" & STAFF & "', 2);" &
+                    "INSERT INTO Login ([user], pwd, card, livAbi) VALUES ('anna.bianchi', 'secret2', 'C3000003', 1);")
             Dim staffCard = Device.BlankCard(STAFF)
             staffCard(3) = "00001234"
             staffCard(4) = "02010000"

@@ -15,17 +15,21 @@ Public Class ConfigTests
     End Function
 
     ''' <summary>
-    ''' Waits for the open colour, font or file dialog, acts on its controls as the user does and
-    ''' presses its button.
+    ''' Presses a button of frmConfig that opens a colour, font or file dialog, acts on the dialog's
+    ''' controls as the user does, presses its button and waits for the handler to end.
     ''' </summary>
-    Private Shared Sub InDialog(act As Action(Of List(Of Control)), button As String)
+    Private Shared Sub UseDialog(opener As Func(Of Button), act As Action(Of List(Of Control)), button As String)
+        Dim done = False
+        Ui.Post(Sub()
+                    opener().PerformClick()
+                    done = True
+                End Sub)
         Dim dialog As Func(Of Form) = Function() Application.OpenForms.Cast(Of Form).FirstOrDefault(Function(f) f.GetType().Name = "DialogForm" AndAlso f.Visible)
         Ui.WaitFor(Function() dialog() IsNot Nothing, "the dialog")
-        Ui.Run(Sub()
-                   Dim all = AllControls(dialog())
-                   act(all)
-                   all.OfType(Of Button).First(Function(b) b.Text = button).PerformClick()
-               End Sub)
+        Dim all = Ui.Run(Function() AllControls(dialog()))
+        Ui.Run(Sub() act(all))
+        Ui.Post(Sub() all.OfType(Of Button).First(Function(b) b.Text = button).PerformClick())
+        Ui.WaitFor(Function() done, "the dialog's choice")
     End Sub
 
     Private Shared Sub OpenHotelData()
@@ -49,22 +53,22 @@ Public Class ConfigTests
                End Sub)
 
         Dim back As Color
-        Ui.Post(Sub() Forms.frmConfig.btnBkCol.PerformClick())
-        InDialog(Sub(c)
-                     Dim swatch = c.First(Function(x) x.GetType().Name = "SmallColorControl")
-                     back = CType(swatch.GetType().GetProperty("InternalColor").GetValue(swatch), Color)
-                     Ui.Click(swatch)
-                 End Sub, "OK")
-        Ui.Post(Sub() Forms.frmConfig.btnFont.PerformClick())
-        InDialog(Sub(c)
-                     Dim lists = c.OfType(Of ListBox)()
-                     lists.First(Function(l) l.Items.Contains("14")).SelectedItem = "14"
-                     lists.First(Function(l) l.Items.Contains("Bold")).SelectedItem = "Bold"
-                     Dim colours = c.OfType(Of ComboBox).First(Function(x) x.GetType().Name = "ColorComboBox")
-                     colours.SelectedItem = colours.Items.Cast(Of Object).First(Function(i) i.ToString = "Navy")
-                 End Sub, "OK")
-        Ui.Post(Sub() Forms.frmConfig.btnImage.PerformClick())
-        InDialog(Sub(c) c.OfType(Of ComboBox).First(Function(x) x.Text = "OpenFileDialog1").Text = logo, "Open")
+        UseDialog(Function() Forms.frmConfig.btnBkCol,
+                  Sub(c)
+                      Dim swatch = c.First(Function(x) x.GetType().Name = "SmallColorControl")
+                      back = CType(swatch.GetType().GetProperty("InternalColor").GetValue(swatch), Color)
+                      Ui.Click(swatch)
+                  End Sub, "OK")
+        UseDialog(Function() Forms.frmConfig.btnFont,
+                  Sub(c)
+                      Dim lists = c.OfType(Of ListBox)()
+                      lists.First(Function(l) l.Items.Contains("14")).SelectedItem = "14"
+                      lists.First(Function(l) l.Items.Contains("Bold")).SelectedItem = "Bold"
+                      Dim colours = c.OfType(Of ComboBox).First(Function(x) x.GetType().Name = "ColorComboBox")
+                      colours.SelectedItem = colours.Items.Cast(Of Object).First(Function(i) i.ToString = "Navy")
+                  End Sub, "OK")
+        UseDialog(Function() Forms.frmConfig.btnImage,
+                  Sub(c) c.OfType(Of ComboBox).First(Function(x) x.Text = "OpenFileDialog1").Text = logo, "Open")
 
         Ui.Post(Sub() Forms.frmConfig.btnSave.PerformClick())
         Assert.Contains(Text(145), Ui.Answer())
@@ -90,7 +94,7 @@ Public Class ConfigTests
                     End Sub
         Ui.Run(Sub() Ui.Click(Forms.frmConfig.pbxClose))
         Ui.Run(shown)
-        StartFresh(newDb:=False)
+        StartAsAdmin(newDb:=False)
         Ui.Run(shown)
     End Sub
 

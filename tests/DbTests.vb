@@ -9,6 +9,7 @@ Public Class DbTests
         Assert.Equal(before + 1, Db.Scalar("SELECT COUNT(*) FROM Operazioni"))
         Assert.Equal("12|Room: S.001|Administrator|ADMIN|Check-out forzato|Forced check-out|Erzwungener Check-out",
                      Db.Scalar("SELECT operation || '|' || note || '|' || user || '|' || cardID || '|' || OpTxtL1 || '|' || OpTxtL2 || '|' || OpTxtL3 FROM Operazioni ORDER BY ID DESC LIMIT 1"))
+        Assert.Matches("^\d\d/\d\d/\d{4} - \d\d:\d\d\.\d\d$", CStr(Db.Scalar("SELECT timestamp FROM Operazioni ORDER BY ID DESC LIMIT 1")))
 
         Assert.False(Ui.Run(Function() sqlAddOperation(99, "---", Forms.frmMain)))
         Assert.Equal(before + 1, Db.Scalar("SELECT COUNT(*) FROM Operazioni"))

@@ -1,6 +1,9 @@
 Imports System.IO
 
-''' <summary>prgALB's frame rules: building, CRC, byte order, reading replies, writing a card.</summary>
+''' <summary>
+''' prgALB's frame rules: building, CRC, byte order, reading replies, writing a card. prgALB runs
+''' inside the started program (it belongs to the main window, whose poll timer uses the port).
+''' </summary>
 Public Class FrameTests
 
     ''' <summary>The bytes costruisciBuffer placed in the transmit buffer, as hex text.</summary>
@@ -13,6 +16,7 @@ Public Class FrameTests
 
     <Fact>
     Public Sub FramesCarryTheCrcAndEscapeControlBytesCrcIncluded()
+        StartWithProgrammer()
         Ui.Run(Sub()
                    ' CRC-8/MAXIM check value of "123456789"; Hex drops the leading zero.
                    Assert.Equal("A1", prgALB.calcolaCRC("313233343536373839"))
@@ -29,21 +33,9 @@ Public Class FrameTests
         Assert.Equal("0211F11B0203", Built("11F1", True))
     End Sub
 
-    ''' <summary>The programmer port open on the stand-in, as frmMain_Load opens it.</summary>
-    Private Shared Sub OpenPort()
-        Device.Start()
-        Ui.Run(Sub()
-                   If prgALB.status = "Open" Then Return
-                   prgALB.createPort()
-                   prgALB.configuredPort = Device.Port
-                   prgALB.status = "Close"
-                   Assert.True(prgALB.openPort())
-               End Sub)
-    End Sub
-
     <Fact>
     Public Sub RepliesAreUnescapedAndATimeoutGivesNothing()
-        OpenPort()
+        StartWithProgrammer()
         ' Bytes written at the stand-in's end of the line reach the program as a reply would.
         Using line As New FileStream(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "scralb.pty"), FileMode.Open, FileAccess.Write, FileShare.ReadWrite)
             Dim send = Sub(hex As String)
@@ -71,7 +63,7 @@ Public Class FrameTests
 
     <Fact>
     Public Sub WritingACardReportsAllAcknowledgedOrTheWordThatFailed()
-        OpenPort()
+        StartWithProgrammer()
         Dim words = Device.BlankCard("12345678")
         words(3) = "01020A1B"
         words(4) = "02000003"

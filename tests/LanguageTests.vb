@@ -20,7 +20,7 @@ Public Class LanguageTests
                    Assert.Equal(TextIn(3, 238), main.lstView.Groups(3).Header)
                End Sub)
 
-        StartFresh(newDb:=False)
+        StartAsAdmin(newDb:=False)
         Ui.Run(Sub()
                    Dim main = Forms.frmMain
                    Assert.True(main.tsmLingua3.Checked)
@@ -30,8 +30,6 @@ Public Class LanguageTests
                    Assert.Equal(TextIn(3, 2), Forms.frmLogin.lblUser.Text)
                End Sub)
 
-        Login("admin", "password")
-        Ui.WaitFor(Function() Not Forms.frmLogin.Visible, "the login dialog to close")
         Ui.Post(Sub() Forms.frmMain.tsmLingua2.PerformClick())
         Ui.WaitFor(Function() Forms.frmMain.tsmPiani.Text = TextIn(2, 39), "the menu in the second language")
         Assert.Equal("2", CStr(Db.Scalar("SELECT Parametro FROM InitConf WHERE ID = 1")))

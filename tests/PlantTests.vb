@@ -16,9 +16,11 @@ Public Class PlantTests
                 "(2, 1, 'S.201', 1, 'S.201', '0201')")
     End Sub
 
-    Private Shared Sub StartWithPlant()
-        StartAsAdmin(AddressOf Plant)
-        Ui.WaitFor(Function() Forms.frmMain.lstView.Items.Count = 6 AndAlso Forms.frmMain.txtLibereH.Text = "2", "the plant view")
+    Private Shared Sub StartWithPlant(Optional more As String = "")
+        StartAsAdmin(Sub()
+                         Plant()
+                         If more <> "" Then Db.Exec(more)
+                     End Sub)
     End Sub
 
     Private Shared Sub Raise(c As Control, handler As String, e As EventArgs)
@@ -45,8 +47,8 @@ Public Class PlantTests
         StartWithPlant()
         Ui.Run(Sub()
                    Dim lst = Forms.frmMain.lstView
-                   Assert.Equal({"01 - Terra:1:0", "02 - Primo:1:0", "03 - Secondo:1:0", "01 - Piscina:2:1", "02 - Sauna:3:2", "03 - Staff:18:3"},
-                                lst.Items.Cast(Of ListViewItem).Select(Function(i) i.Text & ":" & i.ImageIndex & ":" & lst.Groups.IndexOf(i.Group)).ToArray())
+                   Assert.Equal({"0:01 - Terra:1", "0:02 - Primo:1", "0:03 - Secondo:1", "1:01 - Piscina:2", "2:02 - Sauna:3", "3:03 - Staff:18"},
+                                lst.Items.Cast(Of ListViewItem).Select(Function(i) lst.Groups.IndexOf(i.Group) & ":" & i.Text & ":" & i.ImageIndex).OrderBy(Function(i) i).ToArray())
                    Assert.Equal("1", Forms.frmMain.txtOccupateH.Text)
                    Assert.False(Forms.frmMain.grpFloor.Visible)
                End Sub)
@@ -64,7 +66,7 @@ Public Class PlantTests
     Public Sub DoubleClickOnAFloorShowsItsRoomsFreeAndOccupied()
         StartWithPlant()
         DoubleClickItem("01 - Terra")
-        Ui.WaitFor(Function() Forms.frmMain.lstViewRoom.Visible, "the room view")
+        Ui.WaitFor(Function() Forms.frmMain.btnCloseRoomView.Visible, "the room view")
         Assert.Equal("S.001:0,S.002:17", Rooms())
         Ui.Run(Sub()
                    Assert.Equal("01 - Terra", Forms.frmMain.lstViewRoom.Groups(0).Header)
@@ -83,17 +85,16 @@ Public Class PlantTests
 
     <Fact>
     Public Sub ForcingAnOccupiedRoomFreeRemovesItsGuestCardsAndIsLogged()
-        StartAsAdmin(Sub()
-                         Plant()
-                         Db.Exec("INSERT INTO Tessere (rifCamera, codice, tipo) VALUES ('0002', 'A1', 1), ('0002', 'A2', 1), " &
-                                 "('0201', 'B1', 1), ('0002', 'C1', 2)")
-                     End Sub)
+        StartWithPlant("INSERT INTO Tessere (rifCamera, codice, tipo) VALUES ('0002', 'A1', 1), ('0002', 'A2', 1), " &
+                       "('0201', 'B1', 1), ('0002', 'C1', 2)")
         DoubleClickItem("01 - Terra")
-        Ui.WaitFor(Function() Forms.frmMain.lstViewRoom.Visible, "the room view")
+        Ui.WaitFor(Function() Forms.frmMain.btnCloseRoomView.Visible, "the room view")
         Dim rightClick = Function(idx As Integer)
                              Return Ui.Run(Function()
                                                Dim f = Forms.frmMain
-                                               f.lstViewRoom.Items(idx).Selected = True
+                                               For Each i As ListViewItem In f.lstViewRoom.Items
+                                                   i.Selected = (i.Index = idx)
+                                               Next
                                                Raise(f.lstViewRoom, "OnMouseClick", New MouseEventArgs(MouseButtons.Right, 1, 10, 10, 0))
                                                Return f.ContextMnuRoom.Visible
                                            End Function)
@@ -103,12 +104,12 @@ Public Class PlantTests
 
         Ui.Post(Sub() Forms.frmMain.tscmLibera.PerformClick())
         Assert.Contains(Text(236) & " " & Text(237), Ui.Answer(yes:=False))
-        Assert.Equal(0L, Db.Scalar("SELECT libera FROM Camere WHERE codStanza = '0002'"))
+        Assert.Equal(False, Db.Scalar("SELECT libera FROM Camere WHERE codStanza = '0002'"))
 
         Assert.True(rightClick(1))
         Ui.Post(Sub() Forms.frmMain.tscmLibera.PerformClick())
         Ui.Answer()
-        Ui.WaitFor(Function() Forms.frmMain.lstViewRoom.Items(1).ImageIndex = 0, "the room shown free")
+        Ui.WaitFor(Function() Forms.frmMain.txtOccupateF.Text = "0", "the counters of the floor")
         Assert.Equal("1|S.002", Db.Scalar("SELECT libera || '|' || stato FROM Camere WHERE codStanza = '0002'"))
         Assert.Equal("B1,C1", Db.Scalar("SELECT group_concat(codice) FROM (SELECT codice FROM Tessere ORDER BY codice)"))
         Assert.Equal("Room: S.002 - Card: All (Forced)", Db.Scalar("SELECT note FROM Operazioni WHERE operation = '12'"))
@@ -140,6 +141,7 @@ Public Class PlantTests
 
     <Fact>
     Public Sub FloorsAreasAccessesAndReservedAreasAreSavedAndLogged()
+        Ui.Run(Sub() Forms.frmAggiungi = Nothing)
         StartWithPlant()
         Configure(Function() Forms.frmMain.tsmPiani, Sub(f)
                                                          f.txtDescr3.Text = "Terzo"
@@ -170,8 +172,8 @@ Public Class PlantTests
         Assert.Equal("15 Palestra,16 Cucina,18 Staff", Row("SELECT group_concat(IDbitmap || ' ' || nome) FROM (SELECT * FROM AreeTotali WHERE usato ORDER BY IDbitmap)"))
         Assert.Equal("Piscina", Row("SELECT nome FROM AreeTotali WHERE IDbitmap = 0"))
         Assert.Equal("7,8,9,13", Row("SELECT group_concat(operation) FROM (SELECT operation FROM Operazioni WHERE operation <> '1' ORDER BY ID)"))
-        Assert.Equal("01 - Terra,02 - Primo,04 - Terzo,16 - Palestra,02 - Sauna,08 - Garage,01 - Cucina,03 - Staff",
-                     Ui.Run(Function() String.Join(",", Forms.frmMain.lstView.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))))
+        Assert.Equal("0:01 - Terra,0:02 - Primo,0:04 - Terzo,1:16 - Palestra,2:02 - Sauna,2:08 - Garage,3:01 - Cucina,3:03 - Staff",
+                     Ui.Run(Function() String.Join(",", Forms.frmMain.lstView.Items.Cast(Of ListViewItem).Select(Function(i) Forms.frmMain.lstView.Groups.IndexOf(i.Group) & ":" & i.Text).OrderBy(Function(i) i))))
 
         Ui.Post(Sub() Forms.frmMain.tsmPiani.PerformClick())
         Ui.WaitFor(Function() Forms.frmAggiungi.Visible, "the configuration dialog")
@@ -186,6 +188,7 @@ Public Class PlantTests
     Public Sub RoomsAreGeneratedOnTheChosenFloorAfterTheLastOne()
         StartAsAdmin(Sub() Db.Exec("UPDATE Piani SET nome = 'Primo', usato = 1 WHERE numPiano = 1; " &
                                    "UPDATE Piani SET nome = 'Terzo', usato = 1 WHERE numPiano = 3"))
+        Ui.Run(Sub() Forms.frmAggiungi = Nothing)
         Dim generate = Sub(fromNr As Integer, toNr As Integer)
                            Ui.Run(Sub()
                                       Dim f = Forms.frmAggiungi

@@ -11,8 +11,19 @@ Public Module Program
     ''' for the port (first run) and shows the login dialog.
     ''' </summary>
     Public Sub StartFresh(Optional ByVal prepare As Action = Nothing, Optional ByVal newDb As Boolean = True)
+        ' What an earlier test left open: its dialogs are closed, so the code that opened them ends.
+        For attempt = 1 To 50
+            Dim dialogs = Ui.Run(Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.Modal).ToList())
+            If dialogs.Count = 0 Then Exit For
+            Ui.Run(Sub() dialogs.ForEach(Sub(f) f.Close()))
+            Threading.Thread.Sleep(100)
+        Next
+        Dim earlier As Exception = Nothing
+        Do While Ui.errors.TryDequeue(earlier)
+        Loop
+        ' Apart, so that frmMain_Load ends on a live window once its login dialog is gone.
+        Ui.Run(Sub() If Forms.frmLogin.Visible Then Forms.frmLogin.Hide())
         Ui.Run(Sub()
-                   If Forms.frmLogin.Visible Then Forms.frmLogin.Hide()
                    Forms.frmMain = Nothing
                    Forms.frmLogin = Nothing
                End Sub)
@@ -41,10 +52,12 @@ Public Module Program
                      End Sub)
     End Sub
 
-    ''' <summary>Fresh start, logged in with the first-run account (level 9).</summary>
-    Public Sub StartAsAdmin(Optional ByVal prepare As Action = Nothing)
-        StartFresh(prepare)
+    ''' <summary>Fresh start (on the present database with newDb False), logged in with the first-run account (level 9).</summary>
+    Public Sub StartAsAdmin(Optional ByVal prepare As Action = Nothing, Optional ByVal newDb As Boolean = True)
+        StartFresh(prepare, newDb)
         Login("admin", "password")
         Ui.WaitFor(Function() Not Forms.frmLogin.Visible AndAlso Forms.frmMain.Visible, "the main window")
+        ' frmMain_Load ends with the room counters (its queries pump messages): wait for them.
+        Ui.WaitFor(Function() Forms.frmMain.txtOccupateH.Text <> "345", "the room counters")
     End Sub
 End Module

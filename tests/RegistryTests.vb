@@ -64,7 +64,7 @@ Public Class RegistryTests
 
         Ui.Post(Sub() Forms.frmAnagrafica.btnDelete.PerformClick())
         Assert.Contains("Rossi Mario", Ui.Answer())
-        Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM Anagrafica"))
+        Ui.WaitFor(Function() CLng(Db.Scalar("SELECT COUNT(*) FROM Anagrafica")) = 0, "the guest to be deleted")
         Assert.Equal(0, Ui.Run(Function() Forms.frmAnagrafica.dgvAnagrafica.RowCount))
     End Sub
 

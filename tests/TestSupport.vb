@@ -59,7 +59,13 @@ Friend Module Ui
 
     ''' <summary>Starts an action that may open a modal dialog, without waiting for it.</summary>
     Public Sub Post(a As Action)
-        pump.BeginInvoke(a)
+        pump.BeginInvoke(New Action(Sub()
+                                        Try
+                                            a()
+                                        Catch ex As Exception
+                                            errors.Enqueue(ex)
+                                        End Try
+                                    End Sub))
     End Sub
 
     Public Sub WaitFor(cond As Func(Of Boolean), what As String, Optional seconds As Integer = 30)

@@ -3,7 +3,8 @@
 set -euo pipefail
 cd "$(dirname "$0")/.."
 tmp="$(mktemp -d)"
-trap 'rm -rf "$tmp"' EXIT
+# The tests start socat and the programmer stand-in from their folder: stop what is left of them.
+trap 'pkill -f "$PWD/tests/bin/" || true; rm -rf "$tmp"' EXIT
 stubs/monoconfig.sh "$tmp/mono.config"
 export MONO_CONFIG="$tmp/mono.config" MONO_IOMAP=all
 dotnet test tests/TORVITIA.Tests.vbproj "$@"
