@@ -116,12 +116,13 @@ Partial Public Class frmEmployee
             Else
                 cmd2 &= " 'FF/FF/FFFF - FF', 'FF/FF/FFFF - FF'"
             End If
+            cmd2 &= ", '', ''"
 
             For i = 3 To 31
                 cmd1 &= ", word" & CStr(i)
                 cmd2 &= ", '" & sDati(i) & "'"
             Next
-            cmd2 &= ",'', '');"
+            cmd2 &= ");"
 
             If Not myDB.sqlUpdateTable(cmd1 & cmd2, Me, True) Then
                 frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(108, 255) & " " & frmMain.getLanguageText(151, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "")

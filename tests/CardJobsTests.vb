@@ -41,6 +41,16 @@ Public Class CardJobsTests
         GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
+    ''' <summary>Clicks a button that opens a dialog and waits for the dialog to have loaded (Mono shows it before Load).</summary>
+    Private Shared Sub Open(button As Func(Of Button), dialog As Func(Of Form))
+        Dim loaded As Boolean = False
+        Dim onLoad As EventHandler = Sub() loaded = True
+        Ui.Run(Sub() AddHandler dialog().Load, onLoad)
+        Ui.Post(Sub() button().PerformClick())
+        Ui.WaitFor(Function() loaded AndAlso dialog().Visible, "the dialog to load")
+        Ui.Run(Sub() RemoveHandler dialog().Load, onLoad)
+    End Sub
+
     <Fact>
     Public Sub CheckOutClearsTheCardDeletesTheRoomsGuestCardsFreesTheRoomAndIsLogged()
         Licence.Write(PLANT)
@@ -48,8 +58,7 @@ Public Class CardJobsTests
             StartWithProgrammer(AddressOf OccupiedRooms)
             Device.PutCard(GuestCard())
             Ui.WaitFor(Function() Forms.frmMain.btnCheckOut.Enabled, "the check-out button")
-            Ui.Post(Sub() Forms.frmMain.btnCheckOut.PerformClick())
-            Ui.WaitFor(Function() Forms.frmCheckOut.Visible, "the check-out form")
+            Open(Function() Forms.frmMain.btnCheckOut, Function() Forms.frmCheckOut)
             Ui.Run(Sub()
                        Assert.Equal("S.101", Forms.frmCheckOut.txtRoom.Text)
                        Assert.Equal("Rossi", Forms.frmCheckOut.txtCognome.Text)
@@ -91,8 +100,7 @@ Public Class CardJobsTests
             Db.Exec("INSERT INTO Login ([user], pwd, card, livAbi) VALUES ('mario.rossi', 'secret1', '" & STAFF & "', 1);")
             Device.PutCard(GuestCard())
             Ui.WaitFor(Function() Forms.frmMain.btnDetails.Enabled, "the details button")
-            Ui.Post(Sub() Forms.frmMain.btnDetails.PerformClick())
-            Ui.WaitFor(Function() Forms.frmDetails.Visible, "the details form")
+            Open(Function() Forms.frmMain.btnDetails, Function() Forms.frmDetails)
             Ui.Run(Sub()
                        Dim f = Forms.frmDetails
                        Assert.Equal("Rossi", f.txtCognome.Text)
@@ -123,8 +131,7 @@ Public Class CardJobsTests
             staffCard(13) = "00000002"
             Device.PutCard(staffCard)
             Ui.WaitFor(Function() Forms.frmMain.btnDetails.Enabled, "the details button for the staff card")
-            Ui.Post(Sub() Forms.frmMain.btnDetails.PerformClick())
-            Ui.WaitFor(Function() Forms.frmDetails.Visible, "the details form for the staff card")
+            Open(Function() Forms.frmMain.btnDetails, Function() Forms.frmDetails)
             Ui.Run(Sub()
                        Assert.Equal("Elettricista", Forms.frmDetails.txtTipoCarta.Text)
                        Assert.Equal("Rossi", Forms.frmDetails.txtCognome.Text)
@@ -167,13 +174,14 @@ Public Class CardJobsTests
             StartWithProgrammer(AddressOf StaffPlant)
             Device.PutCard(Device.BlankCard(STAFF))
             Ui.WaitFor(Function() Forms.frmMain.btnEmployees.Enabled, "the staff button")
-            Ui.Post(Sub() Forms.frmMain.btnEmployees.PerformClick())
-            Ui.WaitFor(Function() Forms.frmEmployee.Visible, "the staff form")
+            Open(Function() Forms.frmMain.btnEmployees, Function() Forms.frmEmployee)
 
             ' The person is picked from the registry with a double click.
-            Ui.Post(Sub() Forms.frmEmployee.btnAnagrafica.PerformClick())
-            Ui.WaitFor(Function() Forms.frmAnagrafica.Visible AndAlso Forms.frmAnagrafica.dgvAnagrafica.RowCount = 1, "the registry")
-            Ui.Run(Sub() Raise(Forms.frmAnagrafica.dgvAnagrafica, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0)))
+            Open(Function() Forms.frmEmployee.btnAnagrafica, Function() Forms.frmAnagrafica)
+            Ui.Post(Sub()
+                        Forms.frmAnagrafica.dgvAnagrafica.Rows(0).Selected = True
+                        Raise(Forms.frmAnagrafica.dgvAnagrafica, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
+                    End Sub)
             Ui.WaitFor(Function() Not Forms.frmAnagrafica.Visible, "the registry to close")
 
             Ui.Run(Sub()
@@ -242,8 +250,7 @@ Public Class CardJobsTests
             staffCard(18) = "00020004"
             Device.PutCard(staffCard)
             Ui.WaitFor(Function() Forms.frmMain.btnEmployees.Enabled, "the staff button")
-            Ui.Post(Sub() Forms.frmMain.btnEmployees.PerformClick())
-            Ui.WaitFor(Function() Forms.frmEmployee.Visible, "the staff form")
+            Open(Function() Forms.frmMain.btnEmployees, Function() Forms.frmEmployee)
             Ui.Run(Sub()
                        Dim f = Forms.frmEmployee
                        Assert.Equal("Rossi", f.txtCognome.Text)

@@ -199,7 +199,7 @@ Public Class DeviceTests
         Dim lines = File.ReadAllLines(report)
         Assert.Contains("| 01/05/2024 - 10:15.00 |      Guest      |   A1 - B2 - C3 - D4   |", lines)
         Assert.Contains("| 31/12/2024 - 23:59.58 |    Reception    |   00 - 00 - 00 - 1B   |", lines)
-        Assert.Equal(2, lines.Count(Function(l) l.StartsWith("| ") AndAlso l.Contains(" - ")))
+        Assert.Equal(2, lines.Count(Function(l) System.Text.RegularExpressions.Regex.IsMatch(l, "^\| \d\d/\d\d/\d{4} ")))
         Ui.Run(Sub() Forms.frmPassaggi.Close())
         File.Delete(Device.PassagesFile)
     End Sub

@@ -11,11 +11,15 @@ Public Module Program
     ''' for the port (first run) and shows the login dialog.
     ''' </summary>
     Public Sub StartFresh(Optional ByVal prepare As Action = Nothing, Optional ByVal newDb As Boolean = True)
-        ' What an earlier test left open: its dialogs are closed, so the code that opened them ends.
-        For attempt = 1 To 50
-            Dim dialogs = Ui.Run(Function() Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.Modal).ToList())
-            If dialogs.Count = 0 Then Exit For
-            Ui.Run(Sub() dialogs.ForEach(Sub(f) f.Close()))
+        ' What an earlier test left open: its dialogs are closed, so the code that opened them ends,
+        ' and a main window still loading (its room counters pump messages) is let finish.
+        For attempt = 1 To 100
+            Dim busy = Ui.Run(Function()
+                                  Dim dialogs = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso f.Modal).ToList()
+                                  dialogs.ForEach(Sub(f) f.Close())
+                                  Return dialogs.Count > 0 OrElse Application.OpenForms.OfType(Of frmMain)().Any(Function(m) m.txtOccupateH.Text = "345")
+                              End Function)
+            If Not busy Then Exit For
             Threading.Thread.Sleep(100)
         Next
         Dim earlier As Exception = Nothing

@@ -12,6 +12,11 @@ Public Class RegistryTests
         Ui.WaitFor(Function() Forms.frmAnagrafica.Visible, "the registry")
     End Sub
 
+    Private Shared Sub CloseRegistry()
+        Ui.Run(Sub() If Forms.frmAnagrafica.Visible Then Ui.Click(Forms.frmAnagrafica.pbxClose))
+        Ui.WaitFor(Function() Not Forms.frmAnagrafica.Visible, "the registry to close")
+    End Sub
+
     ''' <summary>Double-clicks the grid's first row with the left button.</summary>
     Private Shared Sub DoubleClickFirstRow()
         Ui.Run(Sub()
@@ -66,19 +71,24 @@ Public Class RegistryTests
         Assert.Contains("Rossi Mario", Ui.Answer())
         Ui.WaitFor(Function() CLng(Db.Scalar("SELECT COUNT(*) FROM Anagrafica")) = 0, "the guest to be deleted")
         Assert.Equal(0, Ui.Run(Function() Forms.frmAnagrafica.dgvAnagrafica.RowCount))
+        CloseRegistry()
     End Sub
 
     <Fact>
     Public Sub GuestPickedFromTheStaffFormIsHandedBack()
         StartAsAdmin(Sub() Db.Exec("INSERT INTO Anagrafica (Cognome, Nome) VALUES ('Bianchi', 'Anna')"))
         OpenFromMain()
-        Ui.Run(Sub() Ui.Click(Forms.frmAnagrafica.pbxClose))
+        CloseRegistry()
 
         Ui.Run(Sub() Forms.frmEmployee.anaRow = Nothing)
         Ui.Post(Sub() Forms.frmAnagrafica.ShowDialog(Forms.frmEmployee))
-        Ui.WaitFor(Function() Forms.frmAnagrafica.Visible AndAlso Forms.frmAnagrafica.dgvAnagrafica.Visible, "the registry list")
-        DoubleClickFirstRow()
-        Ui.WaitFor(Function() Not Forms.frmAnagrafica.Visible, "the registry to close")
-        Assert.Equal("Bianchi", Ui.Run(Function() Forms.frmEmployee.anaRow.Cells("Cognome").Value))
+        Try
+            Ui.WaitFor(Function() Forms.frmAnagrafica.Visible AndAlso Forms.frmAnagrafica.dgvAnagrafica.Visible, "the registry list")
+            DoubleClickFirstRow()
+            Ui.WaitFor(Function() Not Forms.frmAnagrafica.Visible, "the registry to close")
+            Assert.Equal("Bianchi", Ui.Run(Function() Forms.frmEmployee.anaRow.Cells("Cognome").Value))
+        Finally
+            CloseRegistry()
+        End Try
     End Sub
 End Class
