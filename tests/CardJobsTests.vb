@@ -41,6 +41,12 @@ Public Class CardJobsTests
         GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {e})
     End Sub
 
+    ''' <summary>Puts a card on the programmer once the main window has polled without one (the login enables the staff button before that).</summary>
+    Private Shared Sub Insert(words As String())
+        Ui.WaitFor(Function() Not Forms.frmMain.btnEmployees.Enabled, "a poll without a card")
+        Device.PutCard(words)
+    End Sub
+
     ''' <summary>Clicks a button that opens a dialog and waits for the dialog to have loaded (Mono shows it before Load).</summary>
     Private Shared Sub Open(button As Func(Of Button), dialog As Func(Of Form))
         Dim loaded As Boolean = False
@@ -56,7 +62,7 @@ Public Class CardJobsTests
         Licence.Write(PLANT)
         Try
             StartWithProgrammer(AddressOf OccupiedRooms)
-            Device.PutCard(GuestCard())
+            Insert(GuestCard())
             Ui.WaitFor(Function() Forms.frmMain.btnCheckOut.Enabled, "the check-out button")
             Open(Function() Forms.frmMain.btnCheckOut, Function() Forms.frmCheckOut)
             Ui.Run(Sub()
@@ -98,7 +104,7 @@ Public Class CardJobsTests
                                 End Sub)
             ' Added once logged in: the first-run account works only while Login is empty.
             Db.Exec("INSERT INTO Login ([user], pwd, card, livAbi) VALUES ('mario.rossi', 'secret1', '" & STAFF & "', 1);")
-            Device.PutCard(GuestCard())
+            Insert(GuestCard())
             Ui.WaitFor(Function() Forms.frmMain.btnDetails.Enabled, "the details button")
             Open(Function() Forms.frmMain.btnDetails, Function() Forms.frmDetails)
             Ui.Run(Sub()
@@ -129,7 +135,7 @@ Public Class CardJobsTests
             staffCard(3) = "00001234"
             staffCard(4) = "02010000"
             staffCard(13) = "00000002"
-            Device.PutCard(staffCard)
+            Insert(staffCard)
             Ui.WaitFor(Function() Forms.frmMain.btnDetails.Enabled, "the details button for the staff card")
             Open(Function() Forms.frmMain.btnDetails, Function() Forms.frmDetails)
             Ui.Run(Sub()
@@ -172,7 +178,7 @@ Public Class CardJobsTests
         Licence.Write(PLANT)
         Try
             StartWithProgrammer(AddressOf StaffPlant)
-            Device.PutCard(Device.BlankCard(STAFF))
+            Insert(Device.BlankCard(STAFF))
             Ui.WaitFor(Function() Forms.frmMain.btnEmployees.Enabled, "the staff button")
             Open(Function() Forms.frmMain.btnEmployees, Function() Forms.frmEmployee)
 
@@ -248,7 +254,7 @@ Public Class CardJobsTests
             staffCard(6) = "2606017F"
             staffCard(13) = "00000002"
             staffCard(18) = "00020004"
-            Device.PutCard(staffCard)
+            Insert(staffCard)
             Ui.WaitFor(Function() Forms.frmMain.btnEmployees.Enabled, "the staff button")
             Open(Function() Forms.frmMain.btnEmployees, Function() Forms.frmEmployee)
             Ui.Run(Sub()
@@ -289,6 +295,7 @@ Public Class CardJobsTests
             Ui.Post(Sub() Forms.frmEmployee.btnRemove.PerformClick())
             Assert.Contains("Bianchi", Ui.Answer())
             WaitLogged(6)
+            Assert.Equal("Type: Pulizie - Card: C3000003", CStr(Db.Scalar("SELECT note FROM Operazioni WHERE operation = '6'")))
             Assert.Equal(0L, Count("Tessere WHERE hex = 'C3000003'"))
             Assert.Equal(0L, Count("Login WHERE card = 'C3000003'"))
             Assert.Equal(1L, Count("Tessere WHERE hex = '" & STAFF & "'"))

@@ -9,6 +9,16 @@ Public Class DeviceTests
     ''' <summary>The plant of the licence the polling tests write, as four hex digits.</summary>
     Private Const PLANT As Integer = &H1A3
 
+    ''' <summary>
+    ''' Takes the card away and waits for the program's poll to see the programmer empty: the
+    ''' program keeps the last card read (serial, words, decoded data) until it sees no card.
+    ''' </summary>
+    Private Shared Sub NoCard()
+        Device.TakeCard()
+        Ui.WaitFor(Function() prgALB.cardSerialNr = "" AndAlso Not prgALB.isWordDataRead AndAlso
+                       (Forms.frmLogin.Visible OrElse Not CardInterface.isCardDecoded), "the programmer seen empty")
+    End Sub
+
     ''' <summary>Waits until the login dialog's card field shows what the programmer reads.</summary>
     Private Shared Sub WaitCardField(serial As String)
         Ui.WaitFor(Function() Forms.frmLogin.txtCard.Text = serial, "the card serial """ & serial & """ in the login dialog")
@@ -17,18 +27,18 @@ Public Class DeviceTests
     <Fact>
     Public Sub StaffCardOnTheProgrammerLogsInUnknownCardIsRefused()
         Device.Start()
-        Device.PutCard(Device.BlankCard("0BADCAFE"))
         StartFresh(Sub()
                        Db.Exec("UPDATE InitConf SET Parametro = '" & Device.Port & "' WHERE ID = 9")
                        Db.Exec("INSERT INTO Login ([user], pwd, card, livAbi) VALUES ('mario', 'secret1', 'A1B2C3D4', 2)")
                    End Sub)
+        NoCard()
+        Device.PutCard(Device.BlankCard("0BADCAFE"))
         WaitCardField("0BADCAFE")
         Ui.Post(Sub() Ui.Click(Forms.frmLogin.pbxCard))
         Assert.Contains(Text(15), Ui.Answer())
         Assert.True(Ui.Run(Function() Forms.frmLogin.Visible))
 
-        Device.TakeCard()
-        WaitCardField("")
+        NoCard()
         Device.PutCard(Device.BlankCard("A1B2C3D4"))
         WaitCardField("A1B2C3D4")
         Ui.Post(Sub() Ui.Click(Forms.frmLogin.pbxCard))
@@ -45,7 +55,6 @@ Public Class DeviceTests
     <Fact>
     Public Sub ReconnectOpensTheClosedPortAndTheProgrammerAnswers()
         Device.Start()
-        Device.TakeCard()
         StartFresh(Sub() Db.Exec("UPDATE InitConf SET Parametro = '" & Device.Port & "' WHERE ID = 9"))
         Assert.False(Ui.Run(Function() Forms.frmLogin.btnReconnect.Enabled))
         Ui.Run(Sub() prgALB.closePort())
@@ -57,6 +66,7 @@ Public Class DeviceTests
                    Assert.True(prgALB.isPortOpen)
                    Assert.False(Forms.frmLogin.btnReconnect.Enabled)
                End Sub)
+        NoCard()
         Device.PutCard(Device.BlankCard("5E5E5E5E"))
         WaitCardField("5E5E5E5E")
         Device.TakeCard()
@@ -104,8 +114,8 @@ Public Class DeviceTests
     Public Sub PolledCardsAreReadAndDecodedButtonsFollowTheTypeUnusedAndBlockedRefused()
         Licence.Write(PLANT)
         Try
-            Device.TakeCard()
             StartWithProgrammer(Sub() Db.Exec("INSERT INTO Camere (IDPiano, IDStanza, nome, libera, stato, codStanza) VALUES (1, 2, '102', 1, '102', '0102')"))
+            NoCard()
             Ui.Run(Sub() Assert.False(Forms.frmMain.btnCheckIn.Enabled))
 
             Device.PutCard(PlantCard("0102", "01", "C0FFEE01"))
@@ -118,8 +128,7 @@ Public Class DeviceTests
                        Assert.Equal("010201A3", CardInterface.cardWords(3))
                    End Sub)
 
-            Device.TakeCard()
-            Ui.WaitFor(Function() Forms.frmMain.lastCard = -1, "the card to be taken away")
+            NoCard()
             Ui.Run(Sub()
                        Assert.False(Forms.frmMain.btnCheckIn.Enabled)
                        Assert.False(Forms.frmMain.btnDetails.Enabled)
@@ -129,16 +138,14 @@ Public Class DeviceTests
             Dim unused = Ui.Answer()
             Assert.Contains(Text(172), unused)
             Assert.Contains(Text(174), unused)
-            Device.TakeCard()
-            Ui.WaitFor(Function() Forms.frmMain.lastCard = -1, "the card to be taken away")
+            NoCard()
 
             Device.PutCard(PlantCard("0000", "08", "C0FFEE03"))
             Dim blocked = Ui.Answer()
             Assert.Contains(Text(172), blocked)
             Assert.Contains(Text(173), blocked)
             Ui.Run(Sub() Assert.False(Forms.frmMain.btnCheckIn.Enabled))
-            Device.TakeCard()
-            Ui.WaitFor(Function() Forms.frmMain.lastCard = -1, "the card to be taken away")
+            NoCard()
         Finally
             Licence.Remove()
         End Try

@@ -49,12 +49,18 @@ Friend Module Ui
         End Get
     End Property
 
+    ''' <summary>Runs f on the UI thread and returns its result; a minute without an answer (a dialog left open) fails the test.</summary>
     Public Function Run(Of T)(f As Func(Of T)) As T
-        Return CType(pump.Invoke(f), T)
+        Dim call_ = pump.BeginInvoke(f)
+        If Not call_.AsyncWaitHandle.WaitOne(TimeSpan.FromMinutes(1)) Then Throw New TimeoutException("The UI thread did not answer")
+        Return CType(pump.EndInvoke(call_), T)
     End Function
 
     Public Sub Run(a As Action)
-        pump.Invoke(a)
+        Run(Function()
+                a()
+                Return True
+            End Function)
     End Sub
 
     ''' <summary>Starts an action that may open a modal dialog, without waiting for it.</summary>
