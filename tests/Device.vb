@@ -21,6 +21,7 @@ Friend Module Device
         Dim link = Path.Combine(Base, Port)
         Dim far = Path.Combine(Base, "scralb.pty")
         File.Delete(link)
+        File.Delete(far)
         socat = Process.Start("socat", "pty,raw,echo=0,link=" & link & " pty,raw,echo=0,link=" & far)
         Dim sw = Stopwatch.StartNew()
         Do Until File.Exists(link) AndAlso File.Exists(far)

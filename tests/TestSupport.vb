@@ -89,12 +89,15 @@ Friend Module Ui
     ''' </summary>
     Public Function Answer(Optional yes As Boolean = True) As String
         WaitFor(Function() Forms.frmMsgBox.Visible, "the message box")
-        Return Run(Function()
-                       Dim box = Forms.frmMsgBox
-                       Dim text = box.lblText.Text
-                       If yes Then box.btnOK.PerformClick() Else box.btnCancel.PerformClick()
-                       Return text
-                   End Function)
+        Dim shown = Run(Function()
+                            Dim box = Forms.frmMsgBox
+                            Dim text = box.lblText.Text
+                            If yes Then box.btnOK.PerformClick() Else box.btnCancel.PerformClick()
+                            Return text
+                        End Function)
+        ' Closed but still modal: its ShowDialog has not returned yet, and a box shown meanwhile would fail.
+        WaitFor(Function() Forms.frmMsgBox.Visible OrElse Not Forms.frmMsgBox.Modal, "the message box to end")
+        Return shown
     End Function
 
     ''' <summary>Raises Click on any control, as a mouse click does (picture boxes have no PerformClick).</summary>

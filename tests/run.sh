@@ -14,7 +14,7 @@ dotnet build tests/TORVITIA.Tests.vbproj -nologo -v q || exit 1
 passed=0
 failed=0
 for class in $(sed -n 's/^Public Class \([A-Za-z]*Tests\)$/\1/p' tests/*.vb | sort); do
-  dotnet test tests/TORVITIA.Tests.vbproj --no-build -nologo --filter "FullyQualifiedName~TORVITIA.Tests.$class." | tee "$tmp/out"
+  timeout 600 dotnet test tests/TORVITIA.Tests.vbproj --no-build -nologo --filter "FullyQualifiedName~TORVITIA.Tests.$class." | tee "$tmp/out"
   result=$?
   summary="$(grep -E 'Failed: +[0-9]+, Passed: +[0-9]+' "$tmp/out" | tail -1)"
   p="$(sed -E 's/.*Passed: +([0-9]+).*/\1/' <<<"$summary")"
