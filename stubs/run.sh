@@ -3,7 +3,7 @@
 #
 #   stubs/run.sh
 #
-# Builds the program and the stand-in when their sources changed, links a pseudo-terminal as
+# Builds the program and the stand-in, links a pseudo-terminal as
 # COM5 (PORT=COMn picks another) in the program's folder (src/bin/Debug/net48), starts the
 # stand-in at its far end and runs `mono TORVITIA.exe` there; both stop when the program exits.
 # In the program, pick the port in the programmer settings (frmSerial).
@@ -26,14 +26,9 @@ port="${PORT:-COM5}"
 cards="${CARD_DIR:-$out/card}"
 dev="$root/stubs/ScrAlb/bin/Debug/net48/ScrAlb.exe"
 
-# Build when the output is missing or older than its sources.
-if [ ! -f "$out/TORVITIA.exe" ] || [ -n "$(find "$root/src" "$root/stubs" -newer "$out/TORVITIA.exe" \
-    \( -name '*.vb' -o -name '*.vbproj' -o -name '*.resx' \) -not -path '*/obj/*' -not -path '*/bin/*' | head -1)" ]; then
-  dotnet build "$root/src" -nologo -v q
-fi
-if [ ! -f "$dev" ] || [ -n "$(find "$root/stubs/ScrAlb" -maxdepth 1 -newer "$dev" -name '*.vb*' | head -1)" ]; then
-  dotnet build "$root/stubs/ScrAlb" -nologo -v q
-fi
+# Builds what changed; the build also makes the database when it is not there.
+dotnet build "$root/src" -nologo -v q
+dotnet build "$root/stubs/ScrAlb" -nologo -v q
 
 mkdir -p "$cards"
 if [ ! -f "$cards/blank.txt" ]; then

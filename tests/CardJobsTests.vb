@@ -87,7 +87,7 @@ Public Class CardJobsTests
             Assert.True(Ui.Run(Function() Forms.frmCheckOut.Visible))
 
             Device.TakeCard()
-            Ui.WaitFor(Function() Not Forms.frmCheckOut.Visible, "the check-out form to close once the card is taken")
+            Ui.WaitFor(Function() Not (Forms.frmCheckOut.Visible OrElse Forms.frmCheckOut.Modal), "the check-out form to close once the card is taken")
         Finally
             Device.TakeCard()
             Licence.Remove()
@@ -128,7 +128,7 @@ Public Class CardJobsTests
             Assert.Equal("01011234", card(3))
             Assert.Equal("10/06/2026 - 12", CStr(Db.Scalar("SELECT fineV FROM Tessere WHERE hex = '" & GUEST & "'")))
             Device.TakeCard()
-            Ui.WaitFor(Function() Not Forms.frmDetails.Visible, "the details form to close once the card is taken")
+            Ui.WaitFor(Function() Not (Forms.frmDetails.Visible OrElse Forms.frmDetails.Modal), "the details form to close once the card is taken")
 
             ' A staff card: details through the service buttons, then erase.
             Dim staffCard = Device.BlankCard(STAFF)
@@ -155,7 +155,7 @@ Public Class CardJobsTests
             Assert.Equal(0L, Count("Login WHERE card = '" & STAFF & "'"))
             Assert.Equal(3L, Count("Tessere"))
             Device.TakeCard()
-            Ui.WaitFor(Function() Not Forms.frmDetails.Visible, "the details form to close once the card is taken")
+            Ui.WaitFor(Function() Not (Forms.frmDetails.Visible OrElse Forms.frmDetails.Modal), "the details form to close once the card is taken")
         Finally
             Device.TakeCard()
             Licence.Remove()
@@ -188,7 +188,7 @@ Public Class CardJobsTests
                         Forms.frmAnagrafica.dgvAnagrafica.Rows(0).Selected = True
                         Raise(Forms.frmAnagrafica.dgvAnagrafica, "OnMouseDoubleClick", New MouseEventArgs(MouseButtons.Left, 2, 0, 0, 0))
                     End Sub)
-            Ui.WaitFor(Function() Not Forms.frmAnagrafica.Visible, "the registry to close")
+            Ui.WaitFor(Function() Not (Forms.frmAnagrafica.Visible OrElse Forms.frmAnagrafica.Modal), "the registry to close")
 
             Ui.Run(Sub()
                        Dim f = Forms.frmEmployee
@@ -228,7 +228,7 @@ Public Class CardJobsTests
                                    " AND [user] = '' AND pwd = '' AND word3 = '00001234' AND word5 = '26123123' AND word18 = '00020004' AND word25 = 'FFFFFFFF' AND word31 = '00000000'"))
             Assert.Equal(1L, Count("Login WHERE [user] = 'mario.rossi' AND pwd = 'secret1' AND card = '" & STAFF & "' AND livAbi = 2"))
             Device.TakeCard()
-            Ui.WaitFor(Function() Not Forms.frmEmployee.Visible, "the staff form to close once the card is taken")
+            Ui.WaitFor(Function() Not (Forms.frmEmployee.Visible OrElse Forms.frmEmployee.Modal), "the staff form to close once the card is taken")
         Finally
             Device.TakeCard()
             Licence.Remove()
@@ -318,7 +318,7 @@ Public Class CardJobsTests
             Assert.Equal(0L, Count("Tessere"))
             Assert.Equal(0L, Count("Login"))
             Device.TakeCard()
-            Ui.WaitFor(Function() Not Forms.frmEmployee.Visible, "the staff form to close once the card is taken")
+            Ui.WaitFor(Function() Not (Forms.frmEmployee.Visible OrElse Forms.frmEmployee.Modal), "the staff form to close once the card is taken")
         Finally
             Device.TakeCard()
             Licence.Remove()

@@ -22,7 +22,7 @@ Public Class CheckInTests
                     dgv.Rows(0).Selected = True
                     Raise(dgv, "OnMouseDoubleClick")
                 End Sub)
-        Ui.WaitFor(Function() Not Forms.frmAnagrafica.Visible AndAlso Forms.frmCheckIn.txtCognome.Text <> "", "the guest in the check-in form")
+        Ui.WaitFor(Function() Not (Forms.frmAnagrafica.Visible OrElse Forms.frmAnagrafica.Modal) AndAlso Forms.frmCheckIn.txtCognome.Text <> "", "the guest in the check-in form")
     End Sub
 
     Private Shared Sub Raise(c As Control, handler As String)
@@ -79,7 +79,7 @@ Public Class CheckInTests
             Assert.Equal("Room: S.101 - Card: " & SERIAL, CStr(Db.Scalar("SELECT note FROM Operazioni WHERE operation = '3'")))
 
             Device.TakeCard()
-            Ui.WaitFor(Function() Not Forms.frmCheckIn.Visible, "the check-in form to close once the card is taken")
+            Ui.WaitFor(Function() Not (Forms.frmCheckIn.Visible OrElse Forms.frmCheckIn.Modal), "the check-in form to close once the card is taken")
             Ui.Run(Sub()
                        Dim room = Forms.frmMain.lstViewRoom.Items.Cast(Of ListViewItem).Single(Function(i) i.Text = "S.101")
                        Assert.Equal(17, room.ImageIndex)
@@ -111,7 +111,7 @@ Public Class CheckInTests
             Ui.Post(Sub() Forms.frmCheckIn.btnCheckIn.PerformClick())
             Assert.Contains(Text(118), Ui.Answer())
             Ui.Run(Sub() Ui.Click(Forms.frmCheckIn.pbxClose))
-            Ui.WaitFor(Function() Not Forms.frmCheckIn.Visible, "the check-in form to close")
+            Ui.WaitFor(Function() Not (Forms.frmCheckIn.Visible OrElse Forms.frmCheckIn.Modal), "the check-in form to close")
 
             ' Licence: no guest, then no room.
             Licence.Write(PLANT)

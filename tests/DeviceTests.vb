@@ -42,7 +42,7 @@ Public Class DeviceTests
         Device.PutCard(Device.BlankCard("A1B2C3D4"))
         WaitCardField("A1B2C3D4")
         Ui.Post(Sub() Ui.Click(Forms.frmLogin.pbxCard))
-        Ui.WaitFor(Function() Not Forms.frmLogin.Visible AndAlso Forms.frmMain.Visible, "the main window")
+        Ui.WaitFor(Function() Not (Forms.frmLogin.Visible OrElse Forms.frmLogin.Modal) AndAlso Forms.frmMain.Visible, "the main window")
         Ui.Run(Sub()
                    Assert.Equal("mario", Forms.frmMain.txtUser.Text)
                    Assert.Equal("A1B2C3D4", Forms.frmMain.txtCard.Text)
@@ -88,7 +88,7 @@ Public Class DeviceTests
         While Device.Log.TryDequeue(Nothing)
         End While
         Ui.Post(Sub() Forms.frmSerial.btnOK.PerformClick())
-        Ui.WaitFor(Function() Not Forms.frmSerial.Visible, "the programmer dialog to close")
+        Ui.WaitFor(Function() Not (Forms.frmSerial.Visible OrElse Forms.frmSerial.Modal), "the programmer dialog to close")
 
         Assert.Equal("COM9", CStr(Db.Scalar("SELECT Parametro FROM InitConf WHERE ID = 9")))
         Assert.Equal("SCR-ALBM1", CStr(Db.Scalar("SELECT Parametro FROM InitConf WHERE ID = 17")))

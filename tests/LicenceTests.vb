@@ -94,7 +94,7 @@ Public Class LicenceTests
             Assert.Equal(Text(21), Ui.Answer())
             Assert.Equal(CStr(PLANT), Stored("License"))
             Ui.Post(Sub() Forms.frmMaster.btnExit.PerformClick())
-            Ui.WaitFor(Function() Not Forms.frmMaster.Visible, "the master form to close")
+            Ui.WaitFor(Function() Not (Forms.frmMaster.Visible OrElse Forms.frmMaster.Modal), "the master form to close")
 
             Assert.True(Ui.Run(Function() Forms.frmMain.btnConfig.Enabled))
             Ui.Post(Sub() Forms.frmMain.btnConfig.PerformClick())

@@ -132,7 +132,7 @@ Public Class PlantTests
                    Assert.False(Forms.frmMsgBox.Visible)
                    Ui.Click(Forms.frmAggiungi.pbxClose)
                End Sub)
-        Ui.WaitFor(Function() Not Forms.frmAggiungi.Visible, "the dialog to close")
+        Ui.WaitFor(Function() Not (Forms.frmAggiungi.Visible OrElse Forms.frmAggiungi.Modal), "the dialog to close")
     End Sub
 
     Private Shared Function Row(sql As String) As String

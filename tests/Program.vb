@@ -60,7 +60,7 @@ Public Module Program
     Public Sub StartAsAdmin(Optional ByVal prepare As Action = Nothing, Optional ByVal newDb As Boolean = True)
         StartFresh(prepare, newDb)
         Login("admin", "password")
-        Ui.WaitFor(Function() Not Forms.frmLogin.Visible AndAlso Forms.frmMain.Visible, "the main window")
+        Ui.WaitFor(Function() Not (Forms.frmLogin.Visible OrElse Forms.frmLogin.Modal) AndAlso Forms.frmMain.Visible, "the main window")
         ' frmMain_Load ends with the room counters (its queries pump messages): wait for them.
         Ui.WaitFor(Function() Forms.frmMain.txtOccupateH.Text <> "345", "the room counters")
     End Sub

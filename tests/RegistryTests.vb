@@ -14,7 +14,7 @@ Public Class RegistryTests
 
     Private Shared Sub CloseRegistry()
         Ui.Run(Sub() If Forms.frmAnagrafica.Visible Then Ui.Click(Forms.frmAnagrafica.pbxClose))
-        Ui.WaitFor(Function() Not Forms.frmAnagrafica.Visible, "the registry to close")
+        Ui.WaitFor(Function() Not (Forms.frmAnagrafica.Visible OrElse Forms.frmAnagrafica.Modal), "the registry to close")
     End Sub
 
     ''' <summary>Double-clicks the grid's first row with the left button.</summary>
@@ -85,7 +85,7 @@ Public Class RegistryTests
         Try
             Ui.WaitFor(Function() Forms.frmAnagrafica.Visible AndAlso Forms.frmAnagrafica.dgvAnagrafica.Visible, "the registry list")
             DoubleClickFirstRow()
-            Ui.WaitFor(Function() Not Forms.frmAnagrafica.Visible, "the registry to close")
+            Ui.WaitFor(Function() Not (Forms.frmAnagrafica.Visible OrElse Forms.frmAnagrafica.Modal), "the registry to close")
             Assert.Equal("Bianchi", Ui.Run(Function() Forms.frmEmployee.anaRow.Cells("Cognome").Value))
         Finally
             CloseRegistry()

@@ -26,7 +26,7 @@ Public Class StartTests
         Assert.Equal(0L, Db.Scalar("SELECT COUNT(*) FROM Operazioni"))
 
         Login("admin", "password")
-        Ui.WaitFor(Function() Not Forms.frmLogin.Visible, "the login dialog to close")
+        Ui.WaitFor(Function() Not (Forms.frmLogin.Visible OrElse Forms.frmLogin.Modal), "the login dialog to close")
         Assert.Equal("Administrator", Ui.Run(Function() Forms.frmMain.txtUser.Text))
         Assert.Equal("1", CStr(Db.Scalar("SELECT operation FROM Operazioni WHERE [user] = 'Administrator'")))
     End Sub
@@ -37,7 +37,7 @@ Public Class StartTests
         Login("mario", "secret2")
         Assert.Contains(Text(14), Ui.Answer())
         Login("mario", "secret1")
-        Ui.WaitFor(Function() Not Forms.frmLogin.Visible, "the login dialog to close")
+        Ui.WaitFor(Function() Not (Forms.frmLogin.Visible OrElse Forms.frmLogin.Modal), "the login dialog to close")
         Ui.Run(Sub()
                    Assert.Equal("1A2B3C4D", Forms.frmMain.txtCard.Text)
                    Assert.False(Forms.frmMain.btnReport.Enabled)
