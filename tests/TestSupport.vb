@@ -30,7 +30,15 @@ Friend Module Ui
                                         created = New Control()
                                         Dim handle = created.Handle
                                         ready.Set()
-                                        Application.Run()
+                                        ' Under Mono an exception in a timer tick can end the loop: it is kept and the loop goes on.
+                                        Do
+                                            Try
+                                                Application.Run()
+                                                Exit Do
+                                            Catch ex As Exception
+                                                errors.Enqueue(ex)
+                                            End Try
+                                        Loop
                                     End Sub)
                 t.IsBackground = True
                 t.SetApartmentState(ApartmentState.STA)
