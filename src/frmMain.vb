@@ -815,9 +815,10 @@ Public Class frmMain
                                 If Not frmMaster.Visible Or (frmMaster.bReload) Then
                                     btnConfig.Enabled = True
                                     ' useMasterData runs only after showForm has been set, for
-                                    ' example by btnConfig_Click.
+                                    ' example by btnConfig_Click. It runs once this tick has returned,
+                                    ' so that the poll goes on while the master form is open.
                                     If frmMaster.showForm Then
-                                        useMasterData(readCard)
+                                        BeginInvoke(New Action(Of CardData)(AddressOf useMasterData), readCard)
                                     End If
                                 End If
                             Case 7 ' Carta ancora da utilizzare .. (per prendere le configurazioni di fabbrica ??? )

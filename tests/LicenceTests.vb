@@ -79,7 +79,7 @@ Public Class LicenceTests
     End Sub
 
     <Fact>
-    Public Sub MasterCardOfTheLicensedPlantRefusesASecondActivationWritesAndReloadsItsSettings()
+    Public Sub MasterCardOfTheLicensedPlantRefusesASecondActivationAndWritesItsSettings()
         Try
             Start(Sub()
                       Licence.Write(PLANT)
@@ -116,11 +116,27 @@ Public Class LicenceTests
             card(4) = "060104D2"
             Ui.Post(Sub() Forms.frmMaster.btnOK.PerformClick())
             Ui.WaitFor(Function() Device.Card().SequenceEqual(card), "the master words on the card", 60)
+        Finally
+            CleanUp()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub MasterFormOpenedByThePollReloadsTheCardAndClosesWhenTheCardIsTaken()
+        Try
+            Start(Sub() Licence.Write(PLANT))
+            Ui.Run(Sub() Forms.frmMaster = Nothing)
+            Dim card = MasterCard()
+            Device.PutCard(card)
+            Ui.WaitFor(Function() Forms.frmMaster.Visible AndAlso Forms.frmMaster.numProssimoClienteM.Value = 1000, "the master form")
 
             card(4) = "060107D0"
             Device.PutCard(card)
             Ui.Post(Sub() Forms.frmMaster.btnReload.PerformClick())
             Ui.WaitFor(Function() Forms.frmMaster.numProssimoClienteM.Value = 2000 AndAlso Forms.frmMaster.Enabled, "the card reloaded")
+
+            Device.TakeCard()
+            Ui.WaitFor(Function() Not (Forms.frmMaster.Visible OrElse Forms.frmMaster.Modal), "the master form to close once the card is taken")
         Finally
             CleanUp()
         End Try
