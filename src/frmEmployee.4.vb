@@ -28,6 +28,7 @@ Partial Public Class frmEmployee
 
         dsnCarta = prgALB.newSerialNr
         If CardInfo.dsnCarta <> dsnCarta Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(239, 255), 1, 0, frmMain.getLanguageText(25, 255), Me, "OK", "", "") : Exit Sub
+        If chkAllowAccess.Checked AndAlso Not checkPWD() Then Exit Sub
 
         pnlWait.Visible = True
         pnlWait.BringToFront()

@@ -206,14 +206,24 @@ Public Class CardJobsTests
                        Assert.Equal("mario.rossi", f.grpLogin.Text)
                    End Sub)
 
-            For Each pwd In {({"abc", "abc", Text(163)}), ({"secret1", "secret2", Text(162)}), ({"secret1", "secret1", Text(165)})}
+            ' Genera refuses passwords that differ, then a short one, before anything is written.
+            For Each pwd In {({"secret1", "secret2", Text(162)}), ({"abc", "abc", Text(163)})}
                 Ui.Run(Sub()
                            Forms.frmEmployee.txtPwd1.Text = pwd(0)
                            Forms.frmEmployee.txtPwd2.Text = pwd(1)
                        End Sub)
-                Ui.Post(Sub() Forms.frmEmployee.btnCheck.PerformClick())
+                Ui.Post(Sub() Forms.frmEmployee.btnGenerate.PerformClick())
                 Assert.Contains(pwd(2), Ui.Answer())
+                Assert.Equal(Device.BlankCard(STAFF), Device.Card())
+                Assert.Equal(0L, Count("Login"))
+                Assert.Equal(0L, Count("Tessere"))
             Next
+            Ui.Run(Sub()
+                       Forms.frmEmployee.txtPwd1.Text = "secret1"
+                       Forms.frmEmployee.txtPwd2.Text = "secret1"
+                   End Sub)
+            Ui.Post(Sub() Forms.frmEmployee.btnCheck.PerformClick())
+            Assert.Contains(Text(165), Ui.Answer())
 
             Ui.Post(Sub() Forms.frmEmployee.btnGenerate.PerformClick())
             WaitLogged(5)
