@@ -1,6 +1,14 @@
 ''' <summary>J12 hotel data (frmConfig).</summary>
 Public Class ConfigTests
 
+    ''' <summary>
+    ''' Mono's file dialog reads the folder it last showed once per process: a folder since removed
+    ''' (an earlier run's) leaves its Open button without effect.
+    ''' </summary>
+    Shared Sub New()
+        IO.File.Delete(IO.Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.Personal), ".mono", "mwf_config"))
+    End Sub
+
     Private Shared Function Conf(id As Integer) As String
         Return CStr(Db.Scalar("SELECT Parametro FROM InitConf WHERE ID = " & id))
     End Function

@@ -27,9 +27,12 @@ Public Module Program
         Loop
         ' Apart, so that frmMain_Load ends on a live window once its login dialog is gone.
         Ui.Run(Sub() If Forms.frmLogin.Visible Then Forms.frmLogin.Hide())
+        ' Every form of the earlier start goes, with its timers: a closed dialog's timer (the clock's)
+        ' would otherwise call the new main window before it has loaded its texts.
         Ui.Run(Sub()
-                   Forms.frmMain = Nothing
-                   Forms.frmLogin = Nothing
+                   For Each p In GetType(TORVITIA.My.MyProject.MyForms).GetProperties()
+                       p.SetValue(Forms, Nothing)
+                   Next
                End Sub)
         If newDb Then Db.Reset()
         If prepare IsNot Nothing Then prepare()
