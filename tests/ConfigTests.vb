@@ -41,14 +41,15 @@ Public Class ConfigTests
     End Sub
 
     Private Shared Sub OpenHotelData()
-        Ui.Run(Sub() Forms.frmConfig = Nothing)
         Ui.Post(Sub() Forms.frmMain.tsmDatiHotel.PerformClick())
         Ui.WaitFor(Function() Forms.frmConfig.Visible, "the hotel data form")
     End Sub
 
     <Fact>
     Public Sub HotelDataAreSavedShownAndUsedAtTheNextStart()
-        Dim logo = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logo.png")
+        ' No image extension: for an image file Mono's file dialog starts a thumbnail thread, which
+        ' deadlocks with its Open button when that is pressed (at once, as here) before the thread ends.
+        Dim logo = IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "logo")
         Using b As New Bitmap(7, 5)
             b.Save(logo, Imaging.ImageFormat.Png)
         End Using

@@ -53,7 +53,6 @@ Public Class LicenceTests
     Public Sub MasterCardOfANewPlantActivatesTheLicence()
         Try
             Start(Sub() Licence.Remove())
-            Ui.Run(Sub() Forms.frmMaster = Nothing)
             Device.PutCard(MasterCard())
             Ui.WaitFor(Function() Forms.frmMaster.Visible, "the master form")
             Ui.Run(Sub()
@@ -86,7 +85,6 @@ Public Class LicenceTests
                       Db.Exec("UPDATE Accessi SET nome = 'Spa', usato = 1 WHERE IDAccScalare = 2")
                       Db.Exec("UPDATE AreeTotali SET nome = 'Pool', usato = 1 WHERE IDbitmap = 2")
                   End Sub)
-            Ui.Run(Sub() Forms.frmMaster = Nothing)
             Dim card = MasterCard()
             Device.PutCard(card)
             Ui.WaitFor(Function() Forms.frmMaster.Visible, "the master form")
@@ -125,7 +123,6 @@ Public Class LicenceTests
     Public Sub MasterFormOpenedByThePollReloadsTheCardAndClosesWhenTheCardIsTaken()
         Try
             Start(Sub() Licence.Write(PLANT))
-            Ui.Run(Sub() Forms.frmMaster = Nothing)
             Dim card = MasterCard()
             Device.PutCard(card)
             Ui.WaitFor(Function() Forms.frmMaster.Visible AndAlso Forms.frmMaster.numProssimoClienteM.Value = 1000, "the master form")

@@ -141,7 +141,6 @@ Public Class PlantTests
 
     <Fact>
     Public Sub FloorsAreasAccessesAndReservedAreasAreSavedAndLogged()
-        Ui.Run(Sub() Forms.frmAggiungi = Nothing)
         StartWithPlant()
         Configure(Function() Forms.frmMain.tsmPiani, Sub(f)
                                                          f.txtDescr3.Text = "Terzo"
@@ -188,7 +187,6 @@ Public Class PlantTests
     Public Sub RoomsAreGeneratedOnTheChosenFloorAfterTheLastOne()
         StartAsAdmin(Sub() Db.Exec("UPDATE Piani SET nome = 'Primo', usato = 1 WHERE numPiano = 1; " &
                                    "UPDATE Piani SET nome = 'Terzo', usato = 1 WHERE numPiano = 3"))
-        Ui.Run(Sub() Forms.frmAggiungi = Nothing)
         Dim generate = Sub(fromNr As Integer, toNr As Integer)
                            Ui.Run(Sub()
                                       Dim f = Forms.frmAggiungi

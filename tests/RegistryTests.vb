@@ -31,7 +31,6 @@ Public Class RegistryTests
     <Fact>
     Public Sub NewGuestIsSavedListedModifiedAndDeleted()
         StartAsAdmin()
-        Ui.Run(Sub() Forms.frmAnagrafica = Nothing)
         OpenFromMain()
         Ui.Run(Sub()
                    Dim f = Forms.frmAnagrafica
