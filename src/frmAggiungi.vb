@@ -403,7 +403,10 @@ Public Class frmAggiungi
                 sSql += ilulu.Replace("'", "''") + "', true, 0, '" + ilulu.Replace("'", "''") + "', '" + codice + "');"
 
                 nRooms += 1
-                myDB.sqlUpdateTable(sSql, Me, True)
+                If Not myDB.sqlUpdateTable(sSql, Me, True) Then
+                    frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(108, 255), 1, 0, frmMain.getLanguageText(17, 255), Me, "OK", "", "")
+                    Exit For
+                End If
             Next i
         End If
 
