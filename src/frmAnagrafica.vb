@@ -84,6 +84,7 @@ Public Class frmAnagrafica
         '
         ' get the selectedRow (0)
         '
+        If dgvAnagrafica.SelectedRows.Count = 0 Then Return             ' no selected Row
         aRow = dgvAnagrafica.SelectedRows(0)                            ' always copy the first Row
         '
         If e.Button = MouseButtons.Right Then                           ' for Right Mouse button ...
@@ -113,6 +114,7 @@ Public Class frmAnagrafica
                     txtNazione.Text = aRow.Cells("Nazione").Value.ToString
                     '
                     txtTelefono.Text = aRow.Cells("Telefono").Value.ToString
+                    txtFAX.Text = aRow.Cells("FAX").Value.ToString
                     txtCellulare.Text = aRow.Cells("Cellulare").Value.ToString
                     txtEmail.Text = aRow.Cells("Email").Value.ToString
                     '
@@ -189,12 +191,13 @@ Public Class frmAnagrafica
             sSql = sSql + "Provincia='" + sqlText(Me.txtProvincia.Text) + "', "
             sSql = sSql + "Nazione='" + sqlText(Me.txtNazione.Text) + "', "
             sSql = sSql + "Telefono='" + sqlText(Me.txtTelefono.Text) + "', "
+            sSql = sSql + "FAX='" + sqlText(Me.txtFAX.Text) + "', "
             sSql = sSql + "Cellulare='" + sqlText(Me.txtCellulare.Text) + "', "
             sSql = sSql + "Email='" + sqlText(Me.txtEmail.Text) + "' "
             sSql = sSql + "WHERE ID=" + currID + "; "
         Else
             sMsg = frmMain.getLanguageText(18, 255)
-            sSql = "INSERT INTO Anagrafica (Cognome, Nome, CF, PIVA, Indirizzo, CAP, Localita, Provincia, Nazione, Telefono, Cellulare, Email) "
+            sSql = "INSERT INTO Anagrafica (Cognome, Nome, CF, PIVA, Indirizzo, CAP, Localita, Provincia, Nazione, Telefono, FAX, Cellulare, Email) "
             sSql = sSql + "VALUES ('" + sqlText(Me.txtCognome.Text) + "', '"
             sSql = sSql + sqlText(Me.txtNome.Text) + "', '"
             sSql = sSql + sqlText(Me.txtCodFisc.Text) + "', '"              ' Codice Fiscale
@@ -205,6 +208,7 @@ Public Class frmAnagrafica
             sSql = sSql + sqlText(Me.txtProvincia.Text) + "', '"
             sSql = sSql + sqlText(Me.txtNazione.Text) + "', '"
             sSql = sSql + sqlText(Me.txtTelefono.Text) + "', '"
+            sSql = sSql + sqlText(Me.txtFAX.Text) + "', '"
             sSql = sSql + sqlText(Me.txtCellulare.Text) + "', '"
             sSql = sSql + sqlText(Me.txtEmail.Text) + "');"
         End If
@@ -213,12 +217,14 @@ Public Class frmAnagrafica
 
             If myDB.sqlUpdateTable(sSql, Me, True) = False Then
                 frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(108, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "", "", "")
+                AnagraficaTableAdapter.Fill(Me.HSEdbDataSet.Anagrafica)
+                Return
             End If
             '
             AnagraficaTableAdapter.Fill(Me.HSEdbDataSet.Anagrafica)
+            '
+            setFormLayout(True, True)
         End If
-        '
-        setFormLayout(True, True)
     End Sub
 
     Private Sub setFormLayout(ByVal bTableVisible As Boolean, Optional ByVal bClearFields As Boolean = False)

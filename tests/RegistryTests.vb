@@ -40,11 +40,13 @@ Public Class RegistryTests
                    f.txtNome.Text = "Mario"
                    f.txtLocalita.Text = "Roma"
                    f.txtEmail.Text = "mario@example.com"
+                   f.txtFAX.Text = "06 123456"
                End Sub)
         Ui.Post(Sub() Forms.frmAnagrafica.btnSave.PerformClick())
         Assert.Contains(Text(18), Ui.Answer())
         Ui.WaitFor(Function() Forms.frmAnagrafica.dgvAnagrafica.Visible, "the list")
         Assert.Equal("Roma", Guest("Localita"))
+        Assert.Equal("06 123456", Guest("FAX"))
         Ui.Run(Sub()
                    Dim grid = Forms.frmAnagrafica.dgvAnagrafica
                    Assert.Equal(1, grid.RowCount)
@@ -57,8 +59,14 @@ Public Class RegistryTests
                    Assert.False(f.dgvAnagrafica.Visible)
                    Assert.Equal("Rossi", f.txtCognome.Text)
                    Assert.Equal("mario@example.com", f.txtEmail.Text)
+                   Assert.Equal("06 123456", f.txtFAX.Text)
                    f.txtLocalita.Text = "Milano"
                End Sub)
+        ' No at the confirmation keeps the record open with what was typed.
+        Ui.Post(Sub() Forms.frmAnagrafica.btnSave.PerformClick())
+        Assert.Contains(Text(19), Ui.Answer(False))
+        Assert.Equal("Milano", Ui.Run(Function() Forms.frmAnagrafica.txtLocalita.Text))
+        Assert.Equal("Roma", Guest("Localita"))
         Ui.Post(Sub() Forms.frmAnagrafica.btnSave.PerformClick())
         Assert.Contains(Text(19), Ui.Answer())
         Ui.WaitFor(Function() Forms.frmAnagrafica.dgvAnagrafica.Visible, "the list")
