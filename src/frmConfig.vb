@@ -57,7 +57,9 @@ Public Class frmConfig
             ' Only the file path is saved, not the image data.
             sImg = imgDialog.FileName.ToString
             Dim img As Image = Image.FromFile(imgDialog.FileName)
+            Dim oldImg As Image = imgHotel.BackgroundImage
             imgHotel.BackgroundImage = img
+            If oldImg IsNot Nothing AndAlso oldImg IsNot frmMain.pnlHotelImg.BackgroundImage Then oldImg.Dispose()
             imgHotel.BackgroundImageLayout = ImageLayout.Stretch
         End If
     End Sub
