@@ -74,9 +74,9 @@ Public Class frmDataOra
         End If
 
         sw.Restart()
-        ' DoEvents lets clicks and timer ticks run during this pause.
+        ' Clicks and timer ticks wait until this pause ends.
         Do
-            My.Application.DoEvents()
+            System.Threading.Thread.Sleep(1)
         Loop While sw.ElapsedMilliseconds < 200
 
         'Perfroming TOGGLE_MON
@@ -88,7 +88,7 @@ Public Class frmDataOra
 
         sw.Restart()
         Do
-            My.Application.DoEvents()
+            System.Threading.Thread.Sleep(1)
         Loop While sw.ElapsedMilliseconds < 200
 
         'Performing WR_PAR_BLK
@@ -110,7 +110,7 @@ Public Class frmDataOra
 
         sw.Restart()
         Do
-            My.Application.DoEvents()
+            System.Threading.Thread.Sleep(1)
         Loop While sw.ElapsedMilliseconds < 200
 
         'Performing SET_TPREAL'
@@ -145,7 +145,7 @@ Public Class frmDataOra
 
         sw.Restart()
         Do
-            My.Application.DoEvents()
+            System.Threading.Thread.Sleep(1)
         Loop While sw.ElapsedMilliseconds < 400
 
         'Performing RD_TPREAL
@@ -173,6 +173,9 @@ Public Class frmDataOra
                 Me.sendStopMON(True)
                 Exit Sub
             End If
+        Else
+            Me.sendStopMON(True)
+            Exit Sub
         End If
 
         dateTime = ""
@@ -227,7 +230,7 @@ Public Class frmDataOra
 
         sw.Restart()
         Do
-            My.Application.DoEvents()
+            System.Threading.Thread.Sleep(1)
         Loop While sw.ElapsedMilliseconds < 200
 
         'Perfroming TOGGLE_MON
@@ -239,7 +242,7 @@ Public Class frmDataOra
 
         sw.Restart()
         Do
-            My.Application.DoEvents()
+            System.Threading.Thread.Sleep(1)
         Loop While sw.ElapsedMilliseconds < 200
 
         'Performing WR_PAR_BLK
@@ -261,7 +264,7 @@ Public Class frmDataOra
 
         sw.Restart()
         Do
-            My.Application.DoEvents()
+            System.Threading.Thread.Sleep(1)
         Loop While sw.ElapsedMilliseconds < 200
 
         sBuffer = "080107020204"
@@ -288,6 +291,9 @@ Public Class frmDataOra
                 Me.sendStopMON(True)
                 Exit Sub
             End If
+        Else
+            Me.sendStopMON(True)
+            Exit Sub
         End If
 
         dateTime = ""
@@ -314,22 +320,23 @@ Public Class frmDataOra
         Dim yy As Int32
         Dim iaS As String = ""
         Dim baS As String
+        Dim dtNow As DateTime = Now
 
         ' Only years after 2000 are encoded. Otherwise the result is empty.
-        If Now.Year > 2000 Then
-            yy = Now.Year - 2000
+        If dtNow.Year > 2000 Then
+            yy = dtNow.Year - 2000
 
-            longDateTime = (365 * yy) + daysToMonth(Now.Month - 1) + (Now.Day - 1)
+            longDateTime = (365 * yy) + daysToMonth(dtNow.Month - 1) + (dtNow.Day - 1)
 
             ' Adds one leap day for each year from 2000 up to the year before this one that is a
             ' multiple of 4. For 2001 that adds 1, and for 2005 it adds 2.
             If (yy <> 0) Then longDateTime += ((yy - 1) \ 4) + 1
 
             ' The current year's 29 February counts only from March on.
-            If ((Now.Month >= 3) And ((yy Mod 4) = 0)) Then longDateTime += 1
+            If ((dtNow.Month >= 3) And ((yy Mod 4) = 0)) Then longDateTime += 1
             ' Seconds since 2000-01-01 00:00, as 8 hex digits, which hold up to 2^32-1 seconds.
             ' For example, 2001-01-01 00:00:00 gives 366 days, 31622400 seconds, hex 01E28500.
-            baS = Microsoft.VisualBasic.Right("00000000" & Format((Now.Second + (Now.Minute * 60) + ((Now.Hour + (24 * longDateTime)) * 3600)), "X"), 8)
+            baS = Microsoft.VisualBasic.Right("00000000" & Format((dtNow.Second + (dtNow.Minute * 60) + ((dtNow.Hour + (24 * longDateTime)) * 3600)), "X"), 8)
             ' The digit pairs are reversed so the least significant byte comes first: 01E28500
             ' becomes 0085E201.
             iaS = Mid(baS, 7, 2) & Mid(baS, 5, 2) & Mid(baS, 3, 2) & Mid(baS, 1, 2)
