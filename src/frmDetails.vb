@@ -518,8 +518,8 @@ Public Class frmDetails
 
         End If
 
-        frmMain.updateRoomView(Integer.Parse(Mid(sDati(3), 2, 1), System.Globalization.NumberStyles.AllowHexSpecifier))
-        frmMain.updateRoomCounters(Integer.Parse(Mid(sDati(3), 2, 1), System.Globalization.NumberStyles.AllowHexSpecifier), "---")
+        frmMain.updateRoomView(Integer.Parse(Mid(cardWords(3), 2, 1), System.Globalization.NumberStyles.AllowHexSpecifier))
+        frmMain.updateRoomCounters(Integer.Parse(Mid(cardWords(3), 2, 1), System.Globalization.NumberStyles.AllowHexSpecifier), "---")
 
         lblWaitOperation.Text = lblWaitOperation.Text & ControlChars.NewLine & frmMain.getLanguageText(149, 255)
         ' Polls the reader at most once a second while keeping the form responsive, and continues

@@ -126,6 +126,7 @@ Public Class CardJobsTests
             Dim card = Device.Card()
             Assert.Equal("26061012", card(5))
             Assert.Equal("01011234", card(3))
+            Ui.WaitFor(Function() Forms.frmMain.lstViewRoom.Items.Count = 2, "the room view of the card's floor")
             Assert.Equal("10/06/2026 - 12", CStr(Db.Scalar("SELECT fineV FROM Tessere WHERE hex = '" & GUEST & "'")))
             Device.TakeCard()
             Ui.WaitFor(Function() Not (Forms.frmDetails.Visible OrElse Forms.frmDetails.Modal), "the details form to close once the card is taken")
