@@ -614,6 +614,7 @@ Partial Class frmMain
         Me.sstrip.Dock = System.Windows.Forms.DockStyle.None
         Me.sstrip.Font = New System.Drawing.Font("Tahoma", 9.75!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.sstrip.ImageScalingSize = New System.Drawing.Size(32, 32)
+        Me.sstrip.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.strpProg})
         Me.sstrip.Location = New System.Drawing.Point(10, 723)
         Me.sstrip.Name = "sstrip"
         Me.sstrip.Size = New System.Drawing.Size(862, 37)
