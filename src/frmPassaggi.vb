@@ -65,9 +65,8 @@ Public Class frmPassaggi
         End If
 
         Wait1.Restart()
-        ' DoEvents keeps the form repainting and tmrRefresh ticking during each 200 ms pause
-        ' between frames.
-        Do : My.Application.DoEvents() : Loop While Wait1.ElapsedMilliseconds < 200
+        ' Clicks and timer ticks wait until each 200 ms pause between frames ends.
+        Do : System.Threading.Thread.Sleep(1) : Loop While Wait1.ElapsedMilliseconds < 200
 
         ' B1 handshake
         card_number = "06FF010702010096"
@@ -77,7 +76,7 @@ Public Class frmPassaggi
         If prgALB.dataTx(0, result) Then returnData = prgALB.dataRx(8, 500)
 
         Wait1.Restart()
-        Do : My.Application.DoEvents() : Loop While Wait1.ElapsedMilliseconds < 200
+        Do : System.Threading.Thread.Sleep(1) : Loop While Wait1.ElapsedMilliseconds < 200
 
         card_number = "06FF010702010096"
         result = prgALB.costruisciBuffer(card_number, True)
@@ -96,7 +95,7 @@ Public Class frmPassaggi
         End If
 
         Wait1.Restart()
-        Do : My.Application.DoEvents() : Loop While Wait1.ElapsedMilliseconds < 200
+        Do : System.Threading.Thread.Sleep(1) : Loop While Wait1.ElapsedMilliseconds < 200
 
 
         card_number = "08010702020C"
@@ -123,6 +122,9 @@ Public Class frmPassaggi
                 sendStopMON(True)
                 Exit Sub
             End If
+        Else
+            sendStopMON(True)
+            Exit Sub
         End If
 
         ' The hex byte at chars 15-16 sets the record count. The loop requests indexes 0 to
@@ -189,10 +191,17 @@ Public Class frmPassaggi
                     Exit Sub
 
                 End If
+            Else
+                PrintLine(fileName, "****************** DOWNLOAD ERROR (Panel Address) *****************")
+                PrintLine(fileName, "+-----------------------+-----------------+-----------------------+")
+
+                FileClose(fileName)
+                sendStopMON(True)
+                Exit Sub
             End If
 
             Wait1.Restart()
-            Do : My.Application.DoEvents() : Loop While Wait1.ElapsedMilliseconds < 200
+            Do : System.Threading.Thread.Sleep(1) : Loop While Wait1.ElapsedMilliseconds < 200
 
             ' A timestamp of FFFFFFFF marks an empty slot, which gets no row.
             If Mid(returnData, 15, 8) <> "FFFFFFFF" Then
