@@ -45,6 +45,7 @@ Public Class frmReport
 
         Finally
 
+            oCon.Close()
             ' This runs even if reading the operation list failed, so the grid is still filled and
             ' labelled. In that case the combo may hold only the first entry and have no
             ' selection.
@@ -164,6 +165,7 @@ Public Class frmReport
 
         Catch errEx As Exception
 
+            If nrFile <> 0 Then FileClose(nrFile)
             frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(211, 255) & " " & errEx.ToString, 1, 0, frmMain.getLanguageText(25, 255), Me, "OK", "", "")
 
         End Try
