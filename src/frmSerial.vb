@@ -50,14 +50,15 @@ Public Class frmSerial
   Private Sub searchPorts()
     ' Lists only FTDI or Texas-prefixed devices whose name contains "USB Serial Port"; % is the
     ' WQL wildcard.
-    Dim searcher As New ManagementObjectSearcher("SELECT * from Win32_PnpEntity where (Manufacturer ='FTDI' or Manufacturer LIKE 'Texas%') and Name LIKE '%USB Serial Port%'")
+    Using searcher As New ManagementObjectSearcher("SELECT * from Win32_PnpEntity where (Manufacturer ='FTDI' or Manufacturer LIKE 'Texas%') and Name LIKE '%USB Serial Port%'")
 
     Try
       cmbPort.Items.Clear()
 
       Dim selectedPort As Integer = -1
       Dim selectedIndex As Integer = -1
-      For Each info As ManagementObject In searcher.Get()
+      Using results As ManagementObjectCollection = searcher.Get()
+      For Each info As ManagementObject In results
         Dim infoName As String = CStr(info.GetPropertyValue("Name"))
 
         ' Takes the text between the first "(" and the last character. For example, "USB Serial
@@ -65,10 +66,12 @@ Public Class frmSerial
         ' name without "(" loses only its last character.
         cmbPort.Items.Add(infoName.Substring(infoName.IndexOf("(") + 1, infoName.Length() - 1 - (infoName.IndexOf("(") + 1)))
       Next
+      End Using
       cmbPort.SelectedIndex = selectedIndex
     Catch ex As Exception
       MsgBox("Eccezione:" + ex.Message)
     End Try
+    End Using
   End Sub
 
   Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click

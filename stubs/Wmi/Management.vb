@@ -66,7 +66,7 @@ Namespace System.Management
     End Class
 
     Public Class ManagementObjectCollection
-        Implements IEnumerable(Of ManagementObject)
+        Implements IEnumerable(Of ManagementObject), IDisposable
 
         Private ReadOnly items As List(Of ManagementObject)
 
@@ -81,9 +81,15 @@ Namespace System.Management
         Private Function GetEnumerator1() As IEnumerator Implements IEnumerable.GetEnumerator
             Return items.GetEnumerator()
         End Function
+
+        ' The list holds nothing to release here.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class ManagementObjectSearcher
+        Implements IDisposable
+
         Private ReadOnly query As String
 
         Public Sub New(ByVal queryString As String)
@@ -93,6 +99,10 @@ Namespace System.Management
         Public Function [Get]() As ManagementObjectCollection
             Return New ManagementObjectCollection(WmiDati.Istanze(Regex.Match(query, "from\s+(\w+)", RegexOptions.IgnoreCase).Groups(1).Value))
         End Function
+
+        ' The query holds nothing to release here.
+        Public Sub Dispose() Implements IDisposable.Dispose
+        End Sub
     End Class
 
     Public Class ManagementClass
