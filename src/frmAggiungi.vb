@@ -371,7 +371,7 @@ Public Class frmAggiungi
             ' The operation is logged before the range check, so a rejected batch is still logged.
             myDB.sqlAddOperation(10, "Piano : " + cmbPiani.Text, Me)
 
-            If r.HasRows Then
+            If r IsNot Nothing AndAlso r.HasRows Then
                 id = CInt(r("IDStanza") + 1) 'new ID
                 intISA = Integer.Parse(Microsoft.VisualBasic.Right(CStr(r("nome")), 3))
             End If

@@ -211,7 +211,7 @@ Public Class frmCheckOut
         'Card type
         sTarget = "SELECT * FROM Tipocarte WHERE Tipo = " & cardVal.type
         myReader = myDB.sqlGetRow(sTarget, Me, myConn)
-        If myReader.HasRows Then
+        If myReader IsNot Nothing AndAlso myReader.HasRows Then
             ' The description column is chosen by language suffix, "DescrL" plus
             ' frmMain.getLanguage.
             txtTipoCarta.Text = CStr(myReader.Item("DescrL" & frmMain.getLanguage))
@@ -221,7 +221,7 @@ Public Class frmCheckOut
         'Room ID and Status
         sTarget = "SELECT * FROM Camere WHERE codStanza = " & "'" & Replace(cardVal.codStanza, "'", "''") & "'"
         myReader = myDB.sqlGetRow(sTarget, Me, myConn)
-        If myReader.HasRows Then
+        If myReader IsNot Nothing AndAlso myReader.HasRows Then
             txtRoom.Text = CStr(myReader.Item("nome"))
         Else
             txtRoom.Text = " --- "
@@ -255,7 +255,7 @@ Public Class frmCheckOut
         pBoxCard.BackgroundImage = Me.imgCarte.Images.Item(cardVal.type \ 5)
         sTarget = "SELECT * FROM Anagrafica INNER JOIN Tessere ON Anagrafica.ID = Tessere.rifAna WHERE Tessere.hex = '" + Replace(cardVal.dsnCarta, "'", "''") + "'"
         myReader = myDB.sqlGetRow(sTarget, Me, myConn)
-        If myReader.HasRows Then
+        If myReader IsNot Nothing AndAlso myReader.HasRows Then
             txtCognome.Text = myReader.Item("cognome").ToString
             txtNome.Text = myReader.Item("nome").ToString
 

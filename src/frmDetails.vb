@@ -168,7 +168,7 @@ Public Class frmDetails
             sSQL = "SELECT * FROM Piani WHERE numPiano = " & nIndex
             sResult = myDB.sqlGetRow(sSQL, Me, myCon)
 
-            If sResult("usato") = True Then
+            If sResult IsNot Nothing AndAlso sResult("usato") = True Then
                 chkSource.Enabled = True
                 chkSource.Text = CType(sResult("Nome"), String)
             Else
@@ -196,14 +196,14 @@ Public Class frmDetails
 
         sSQL = "SELECT * FROM Tipocarte WHERE Tipo = " & cardval.type
         sResult = myDB.sqlGetRow(sSQL, Me, myCon)
-        If sResult.HasRows Then
+        If sResult IsNot Nothing AndAlso sResult.HasRows Then
             txtTipoCarta.Text = CType(sResult.Item("DescrL" & frmMain.getLanguage), String)
         End If
         myCon.Close()
 
         sSQL = "SELECT * FROM Camere WHERE codStanza = '" & Replace(cardval.codStanza, "'", "''") & "'"
         sResult = myDB.sqlGetRow(sSQL, Me, myCon)
-        If sResult.HasRows Then
+        If sResult IsNot Nothing AndAlso sResult.HasRows Then
             txtRoom.Text = CType(sResult.Item("nome"), String)
         Else
             txtRoom.Text = " --- "
@@ -248,7 +248,7 @@ Public Class frmDetails
         sSQL = "SELECT * FROM Tessere WHERE hex = '" & Replace(cardval.dsnCarta, "'", "''") & "';"
         sResult = myDB.sqlGetRow(sSQL, Me, myCon)
 
-        If sResult.HasRows = False Then
+        If sResult Is Nothing OrElse sResult.HasRows = False Then
             frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(166, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "")
             txtCognome.Text = ""
             txtNome.Text = ""
@@ -262,7 +262,7 @@ Public Class frmDetails
                 sSQL = "SELECT * FROM Anagrafica WHERE ID = " & sResult.Item("rifAna")
                 myCon.Close()
                 sResult = myDB.sqlGetRow(sSQL, Me, myCon)
-                If sResult.HasRows = False Then
+                If sResult Is Nothing OrElse sResult.HasRows = False Then
                     frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(167, 255), 1, 14, frmMain.getLanguageText(17, 255), Me, "OK", "", "")
                     txtCognome.Text = ""
                     txtNome.Text = ""

@@ -72,7 +72,7 @@ Partial Public Class frmEmployee
             chkZona = Me.chkZone(idxZona + 1)
             sqlQ = "SELECT * FROM Piani WHERE numPiano = " & idxZona
             drRow = sqlGetRow(sqlQ, Me, DBconn)
-            If drRow.HasRows Then
+            If drRow IsNot Nothing AndAlso drRow.HasRows Then
                 If drRow.Item("usato") = True Then
                     chkZona.Enabled = True
                     chkZona.Text = drRow.Item("Nome").ToString
@@ -169,11 +169,11 @@ Partial Public Class frmEmployee
 
         'preleva il nome dell'utente collegato alla carta (se presente nel DBhse)
 
-        If drRow.HasRows Then
+        If drRow IsNot Nothing AndAlso drRow.HasRows Then
             DBconn.Close()
             sqlQ = "SELECT Tessere.*, Anagrafica.* FROM Tessere INNER JOIN Anagrafica ON Tessere.rifAna = Anagrafica.ID WHERE (((Tessere.hex)='" & Replace(cardval.dsnCarta, "'", "''") & "'));"
             drRow = sqlGetRow(sqlQ, Me, DBconn)
-            If drRow.HasRows Then
+            If drRow IsNot Nothing AndAlso drRow.HasRows Then
                 Me.txtCognome.Text = drRow.Item("cognome")
                 Me.txtNome.Text = drRow.Item("nome")
                 Me.idxAnagrafica = drRow.Item("ID")
@@ -182,7 +182,7 @@ Partial Public Class frmEmployee
                 DBconn.Close()
                 sqlQ = "SELECT * FROM Login WHERE card = '" & Replace(cardval.dsnCarta, "'", "''") & "'"
                 drRow = sqlGetRow(sqlQ, Me, DBconn)
-                If drRow.HasRows Then
+                If drRow IsNot Nothing AndAlso drRow.HasRows Then
                     Me.chkAllowAccess.Checked = drRow.HasRows
                     Me.cmbLivAbi.SelectedIndex = Integer.Parse(drRow.Item("livAbi")) - 1
                     Me.txtPwd1.Text = drRow.Item("pwd").ToString
@@ -212,7 +212,7 @@ Partial Public Class frmEmployee
         Dim blankFields As Integer = 0
 
         'Date field
-        If drRow.HasRows Then
+        If drRow IsNot Nothing AndAlso drRow.HasRows Then
             If drRow.Item("tipo") <> cardval.type Then
                 Call frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(168, 255), 1, 14, frmMain.getLanguageText(17, 255), Me, "OK", "", "")
             Else
@@ -286,7 +286,7 @@ Partial Public Class frmEmployee
 
         sqlQ = "SELECT * FROM tmpServScalare;"
         drRow = sqlGetRow(sqlQ, Me, DBconn)
-        If drRow.HasRows Then
+        If drRow IsNot Nothing AndAlso drRow.HasRows Then
             asCrediti = Integer.Parse(drRow.Item("cred" & idxAccesso))
             asData = drRow.Item("data" & idxAccesso)
             asUnlim = Boolean.Parse(drRow.Item("unlim" & idxAccesso))

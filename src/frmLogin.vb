@@ -46,7 +46,7 @@ Public Class frmLogin
       'archivio utenti non vuoto
       sSql = "SELECT * FROM Login WHERE user='" & txtUser.Text.Replace("'", "''") & "' AND pwd='" & txtPwd.Text.Replace("'", "''") & "'"
       res = myDB.sqlGetRow(sSql, Me, ConnectionDB)
-      If res.HasRows Then
+      If res IsNot Nothing AndAlso res.HasRows Then
         swUser.cardId = res.Item("card").ToString
         swUser.username = res.Item("user").ToString
         swUser.livello = Integer.Parse(CStr(res.Item("livAbi")))
@@ -96,7 +96,7 @@ Public Class frmLogin
     Dim ConnectionDB As New OleDb.OleDbConnection
     sSql = "SELECT * FROM Login WHERE card='" & txtCard.Text.Replace("'", "''") & "'"
     res = myDB.sqlGetRow(sSql, Me, ConnectionDB)
-    If res.HasRows Then
+    If res IsNot Nothing AndAlso res.HasRows Then
       swUser.cardId = res.Item("card")
       swUser.username = res.Item("user")
       swUser.livello = res.Item("livAbi")

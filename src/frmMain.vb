@@ -650,7 +650,7 @@ Public Class frmMain
         strSQL = "SELECT * FROM Camere WHERE codStanza ='" & Replace(rC.codStanza, "'", "''") & "';"
         DBRecordSet = sqlGetRow(strSQL, Me, cmdDB)
 
-        If (DBRecordSet.HasRows) Then
+        If (DBRecordSet IsNot Nothing AndAlso DBRecordSet.HasRows) Then
             ' Caso1 = Stanza libera, da verificare se gli ospiti sono prenotati o meno se tutti devono essere tracciati oppure no .. se arriva uno e
             ' la camera non è prenotata, la porta non si sgancia
             If (DBRecordSet.Item("libera") = True) Then
@@ -1074,7 +1074,7 @@ Public Class frmMain
 
         lstViewRoom.Items.Clear()
         DBRecordSet = sqlGetRow("SELECT * FROM Camere WHERE IDPiano = " & floor & " ORDER BY nome;", Me, cmdDB)
-        If DBRecordSet.HasRows Then
+        If DBRecordSet IsNot Nothing AndAlso DBRecordSet.HasRows Then
             ' The body runs before the first Read, so the reader must already be on its first row
             ' when HasRows is true.
             Do
@@ -1317,6 +1317,7 @@ Public Class frmMain
         If (frmMsgBox.frmMsgBox_Load(textMsg, 2, 0, getLanguageText(26), Me, getLanguageText(38), getLanguageText(32), "") = MsgBoxResult.Yes) Then
             ' An occupied room is found by its state text "<name> (CheckIn)".
             dbRowSet = sqlGetRow("SELECT * FROM Camere WHERE stato = '" & Replace(lstViewRoom.SelectedItems.Item(0).Text, "'", "''") & " (CheckIn)'", Me, cmdDB)
+            If dbRowSet Is Nothing Then Exit Sub
             ' The room code is two hex digits of the floor ID then two of the room ID, e.g. floor
             ' 3 room 12 gives "030C".
             strRoom = Strings.Right("00" & Hex(dbRowSet.Item("IDPiano")), 2) & Strings.Right("00" & Hex(dbRowSet.Item("IDStanza")), 2)

@@ -43,7 +43,7 @@ Module myDB
         'tot camere totali
         strSql = "SELECT COUNT(IDCamera) AS temp FROM Camere"
         myReader = sqlGetRow(strSql, launcher, myCnn)
-        output(0) = myReader.Item("temp")
+        If myReader IsNot Nothing Then output(0) = myReader.Item("temp")
         myCnn.Close()
 
         ' Waits at least 50 ms before the next query, pumping window messages so the form keeps
@@ -56,7 +56,7 @@ Module myDB
         'tot camere libere
         strSql = "SELECT COUNT(IDCamera) AS temp FROM Camere WHERE libera = true"
         myReader = sqlGetRow(strSql, launcher, myCnn)
-        output(1) = myReader.Item("temp")
+        If myReader IsNot Nothing Then output(1) = myReader.Item("temp")
         myCnn.Close()
 
         ' Without a floor, slots 2 and 3 are -1 so callers can tell "not asked" from a count of 0.
@@ -69,7 +69,7 @@ Module myDB
 
             strSql = "SELECT COUNT(IDCamera) AS temp FROM Camere WHERE IDPiano =" & floor
             myReader = sqlGetRow(strSql, launcher, myCnn)
-            output(2) = myReader.Item("temp")
+            If myReader IsNot Nothing Then output(2) = myReader.Item("temp")
             myCnn.Close()
 
             ' tot camere libere piano
@@ -80,7 +80,7 @@ Module myDB
 
             strSql = "SELECT COUNT(IDCamera) AS temp FROM Camere WHERE libera = true AND IDPiano =" & floor
             myReader = sqlGetRow(strSql, launcher, myCnn)
-            output(3) = myReader.Item("temp")
+            If myReader IsNot Nothing Then output(3) = myReader.Item("temp")
             myCnn.Close()
         Else
             output(2) = -1
@@ -137,7 +137,7 @@ Module myDB
 
         ' If idOp has no row in IDOps, nothing is inserted and the function returns Nothing, which
         ' a Boolean caller sees as False.
-        If myReader.HasRows Then
+        If myReader IsNot Nothing AndAlso myReader.HasRows Then
             Dim insCnn As OleDbConnection
             Dim cmd As New OleDbCommand
             Dim connectionS As String
