@@ -30,7 +30,7 @@ Module prgALB
             Return cVal <> 1
         End Get
         Set(ByVal value As Boolean)
-           If value = True Then cVal = searchCard()
+           If value = True Then searchCard()
         End Set
     End Property
     Public Property isRollDataRead() As Boolean
@@ -433,6 +433,8 @@ Module prgALB
                         Else
                             Return False
                         End If
+                    Else
+                        Return False
                     End If
                 Next
                 bRollWasRead = True
@@ -467,6 +469,8 @@ Module prgALB
                         Else
                             Return False
                         End If
+                    Else
+                        Return False
                     End If
                 Next
                 bWordWasRead = True
@@ -611,6 +615,8 @@ Module prgALB
                     Do
                     Loop While sWatch.ElapsedMilliseconds <= tOut
 
+                Else
+                    Exit Function
                 End If
             Next
             writeRollingCode = True
@@ -655,6 +661,8 @@ Module prgALB
                 Else
                     Exit Function
                 End If
+            Else
+                Exit Function
             End If
         Next
         Return CARD_GENERATED_OK

@@ -75,5 +75,10 @@ Public Class FrameTests
 
         Device.TakeCard()
         Assert.Equal(3, Ui.Run(Function() prgALB.writeCard(words, 3, 5)))
+
+        ' A word that cannot be sent is a failure too.
+        Device.PutCard(Device.BlankCard("12345678"))
+        Ui.Run(Sub() prgALB.closePort())
+        Assert.Equal(3, Ui.Run(Function() prgALB.writeCard(words, 3, 5)))
     End Sub
 End Class
