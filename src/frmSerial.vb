@@ -55,8 +55,6 @@ Public Class frmSerial
     Try
       cmbPort.Items.Clear()
 
-      Dim selectedPort As Integer = -1
-      Dim selectedIndex As Integer = -1
       Using results As ManagementObjectCollection = searcher.Get()
       For Each info As ManagementObject In results
         Dim infoName As String = CStr(info.GetPropertyValue("Name"))
@@ -67,7 +65,7 @@ Public Class frmSerial
         cmbPort.Items.Add(infoName.Substring(infoName.IndexOf("(") + 1, infoName.Length() - 1 - (infoName.IndexOf("(") + 1)))
       Next
       End Using
-      cmbPort.SelectedIndex = selectedIndex
+      cmbPort.SelectedIndex = -1
     Catch ex As Exception
       MsgBox("Eccezione:" + ex.Message)
     End Try
