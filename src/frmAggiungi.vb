@@ -276,11 +276,11 @@ Public Class frmAggiungi
         ' This is set only for common and ghost areas, so it stays empty for floors and entrances.
         Dim sSqlGLOBATO As String = ""
         Dim id As Integer
-        Dim intISA As Integer
         ' Stays 0 when the floor has no rooms. Otherwise it is the last three characters of the
         ' last room's name, which must parse as an integer.
+        Dim ultimoNumero As Integer
         Dim codice As String
-        Dim ilulu As String
+        Dim nomeStanza As String
 
         If addType <> 4 Then
             'implementiamo la modifica
@@ -373,16 +373,16 @@ Public Class frmAggiungi
 
             If r IsNot Nothing AndAlso r.HasRows Then
                 id = CInt(r("IDStanza") + 1) 'new ID
-                intISA = Integer.Parse(Microsoft.VisualBasic.Right(CStr(r("nome")), 3))
+                ultimoNumero = Integer.Parse(Microsoft.VisualBasic.Right(CStr(r("nome")), 3))
             End If
             ' The reader is read through conn, so conn is closed only after its values are taken.
             conn.Close()
             ' This is the index of the last new room. Example: last room IDStanza 9 named "S.010",
-            ' from 11 to 14 gives id 10, intISA 10 and nRooms 13.
+            ' from 11 to 14 gives id 10, ultimoNumero 10 and nRooms 13.
             Dim nRooms As Integer = (numTo.Value - numFrom.Value) + id
 
             'controlliamo le impostazioni
-            If nRooms > 128 Or nRooms < id Or numTo.Value <= intISA Or numFrom.Value <= intISA Then
+            If nRooms > 128 Or nRooms < id Or numTo.Value <= ultimoNumero Or numFrom.Value <= ultimoNumero Then
                 Call frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(207, 255), 1, 11, frmMain.getLanguageText(25, 255), Me, "OK", "", "")
                 Exit Sub
             Else
@@ -393,14 +393,14 @@ Public Class frmAggiungi
             For i As Integer = numFrom.Value To numTo.Value
                 ' Right keeps only three digits, so numbers above 999 lose their leading digits.
                 ' For example, 1005 becomes "005".
-                ilulu = txtPrefix.Text.ToString() + Microsoft.VisualBasic.Right("000" + CStr(i), 3)
+                nomeStanza = txtPrefix.Text.ToString() + Microsoft.VisualBasic.Right("000" + CStr(i), 3)
                 ' Example: floor 3 and room index 10 give "030A". The 128 cap keeps the room index
                 ' within the two hex digits kept by Right.
                 codice = "0" + Hex(cmbPiani.SelectedValue) + Microsoft.VisualBasic.Right("000" + Hex(nRooms), 2)
 
                 sSql = "INSERT INTO Camere (IDStanza, IDPiano, nome, libera, progCLI, stato, codStanza) "
                 sSql += "VALUES (" + CStr(nRooms) + ", " + CStr(cmbPiani.SelectedValue) + ", '"
-                sSql += ilulu.Replace("'", "''") + "', true, 0, '" + ilulu.Replace("'", "''") + "', '" + codice + "');"
+                sSql += nomeStanza.Replace("'", "''") + "', true, 0, '" + nomeStanza.Replace("'", "''") + "', '" + codice + "');"
 
                 nRooms += 1
                 If Not myDB.sqlUpdateTable(sSql, Me, True) Then

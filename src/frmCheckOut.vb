@@ -117,7 +117,7 @@ Public Class frmCheckOut
         lblWaitOperation.Text = lblWaitOperation.Text + Chr(13) + Chr(10) + frmMain.getLanguageText(149, 255)
 
         watch.Restart()
-        Dim v As Boolean = True
+        Dim bCardIsPresent As Boolean = True
 
         ' The card is polled once per second while messages are pumped. There is no timeout, so
         ' the form closes only after the card leaves the reader.
@@ -125,10 +125,10 @@ Public Class frmCheckOut
             My.Application.DoEvents()
 
             If watch.ElapsedMilliseconds > 1000 Then
-                v = prgALB.isCardPresent
+                bCardIsPresent = prgALB.isCardPresent
                 watch.Restart()
             End If
-        Loop While v = True
+        Loop While bCardIsPresent = True
 
         pnlWait.Visible = False
         setButtons(True)

@@ -365,7 +365,7 @@ Public Class frmDataOra
         Dim leapDays As Int64
         Dim remain4 As Int64
         Dim dayOfYear As Int64
-        Dim daysInMonth As Int64
+        Dim daysBeforeMonth As Int64
         Dim i As Int32
 
         totMinutes = binary \ 60
@@ -389,17 +389,17 @@ Public Class frmDataOra
         If ((remain4 <= 365) And (remain4 >= 60)) Then dayOfYear += 1
 
         i = 13
-        daysInMonth = 366
+        daysBeforeMonth = 366
 
         Do
             i -= 1
-            daysInMonth = daysToMonth(i)
+            daysBeforeMonth = daysToMonth(i)
 
             ' From March on, leap years have one more day before the month starts.
-            If ((i >= 2) And ((yy Mod 4) = 0)) Then daysInMonth += 1
-        Loop While (dayOfYear < daysInMonth)
+            If ((i >= 2) And ((yy Mod 4) = 0)) Then daysBeforeMonth += 1
+        Loop While (dayOfYear < daysBeforeMonth)
 
-        ddI = dayOfYear - daysInMonth + 1
+        ddI = dayOfYear - daysBeforeMonth + 1
         ' 2000-01-01 was a Saturday, so day 0 maps to 6. This matches DayOfWeek numbering, where
         ' Sunday is 0.
         wdI = (totDays + 6) Mod 7

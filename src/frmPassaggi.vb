@@ -30,7 +30,7 @@ Public Class frmPassaggi
         Dim bufferAssociationTable(500) As Byte
 
         Dim fileExist As String
-        Dim fileName As String
+        Dim fileNr As Integer
         Dim result As Integer
 
         Dim checksum As String
@@ -140,20 +140,20 @@ Public Class frmPassaggi
 
         'preparo il file-report: crea se non esiste, altrimenti append
         fileExist = Dir(My.Application.Info.DirectoryPath & "\" & txtFilename.Text & ".txt")
-        fileName = FreeFile()
+        fileNr = FreeFile()
 
         If fileExist = "" Then
-            FileOpen(fileName, My.Application.Info.DirectoryPath & "\" & txtFilename.Text & ".txt", OpenMode.Output, OpenAccess.Write)
-            PrintLine(fileName, "+-----------------------------------------------------------------+")
-            PrintLine(fileName, "|       5 3 G A 7 2 - T M  :  S T O R E D   P A S S A G E S       |")
-            PrintLine(fileName, "+-----------------------------------------------------------------+")
+            FileOpen(fileNr, My.Application.Info.DirectoryPath & "\" & txtFilename.Text & ".txt", OpenMode.Output, OpenAccess.Write)
+            PrintLine(fileNr, "+-----------------------------------------------------------------+")
+            PrintLine(fileNr, "|       5 3 G A 7 2 - T M  :  S T O R E D   P A S S A G E S       |")
+            PrintLine(fileNr, "+-----------------------------------------------------------------+")
         Else
-            FileOpen(fileName, My.Application.Info.DirectoryPath & "\" & txtFilename.Text & ".txt", OpenMode.Append, OpenAccess.ReadWrite)
+            FileOpen(fileNr, My.Application.Info.DirectoryPath & "\" & txtFilename.Text & ".txt", OpenMode.Append, OpenAccess.ReadWrite)
         End If
-        PrintLine(fileName, "*** Download procedure executed timestamp : " & Now.ToString & " ***")
-        PrintLine(fileName, "+-----------------------------------------------------------------+")
-        PrintLine(fileName, "|   T i m e s t a m p   |     T y p e     |   S e r i a l   N r   |")
-        PrintLine(fileName, "+-----------------------+-----------------+-----------------------+")
+        PrintLine(fileNr, "*** Download procedure executed timestamp : " & Now.ToString & " ***")
+        PrintLine(fileNr, "+-----------------------------------------------------------------+")
+        PrintLine(fileNr, "|   T i m e s t a m p   |     T y p e     |   S e r i a l   N r   |")
+        PrintLine(fileNr, "+-----------------------+-----------------+-----------------------+")
 
         For i As Integer = 0 To prevPassEvent + 1
             ' The record index goes out as two hex digits, e.g. 26 as "1A".
@@ -171,31 +171,31 @@ Public Class frmPassaggi
                 returnData = prgALB.dataRx(18 + 20, 1000)
                 If returnData <> "" Then
                     If Mid(returnData, 3, 6) <> "070108" Then
-                        PrintLine(fileName, "****************** DOWNLOAD ERROR (Panel Address) *****************")
-                        PrintLine(fileName, "+-----------------------+-----------------+-----------------------+")
+                        PrintLine(fileNr, "****************** DOWNLOAD ERROR (Panel Address) *****************")
+                        PrintLine(fileNr, "+-----------------------+-----------------+-----------------------+")
 
                         ' The file is closed before leaving, so the partial report keeps the error
                         ' line.
-                        FileClose(fileName)
+                        FileClose(fileNr)
                         sendStopMON(True)
                         Exit Sub
 
                     End If
                 Else
 
-                    PrintLine(fileName, "****************** DOWNLOAD ERROR (Panel Address) *****************")
-                    PrintLine(fileName, "+-----------------------+-----------------+-----------------------+")
+                    PrintLine(fileNr, "****************** DOWNLOAD ERROR (Panel Address) *****************")
+                    PrintLine(fileNr, "+-----------------------+-----------------+-----------------------+")
 
-                    FileClose(fileName)
+                    FileClose(fileNr)
                     sendStopMON(True)
                     Exit Sub
 
                 End If
             Else
-                PrintLine(fileName, "****************** DOWNLOAD ERROR (Panel Address) *****************")
-                PrintLine(fileName, "+-----------------------+-----------------+-----------------------+")
+                PrintLine(fileNr, "****************** DOWNLOAD ERROR (Panel Address) *****************")
+                PrintLine(fileNr, "+-----------------------+-----------------+-----------------------+")
 
-                FileClose(fileName)
+                FileClose(fileNr)
                 sendStopMON(True)
                 Exit Sub
             End If
@@ -224,15 +224,15 @@ Public Class frmPassaggi
 
                 ' Field widths (21, 11 and 17 characters) plus the padding spaces match the header
                 ' columns.
-                PrintLine(fileName, "| " & timeStamp & " |   " & card_number & "   |   " & serialNr & "   |")
+                PrintLine(fileNr, "| " & timeStamp & " |   " & card_number & "   |   " & serialNr & "   |")
 
             End If
 
         Next
 
-        PrintLine(fileName, "+-----------------------+-----------------+-----------------------+")
+        PrintLine(fileNr, "+-----------------------+-----------------+-----------------------+")
 
-        FileClose(fileName)
+        FileClose(fileNr)
 
         Call frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(246, 255) & " " & My.Application.Info.DirectoryPath & "\" & txtFilename.Text & ".txt", 1, 10, frmMain.getLanguageText(146, 255), Me, "OK", "", "")
 
