@@ -354,13 +354,13 @@ Public Class frmAggiungi
 
             ' Each type writes its own operation code to the log.
             If addType = 1 Then
-                myDB.sqlAddOperation(7, "---", Me)
+                myDB.sqlAddOperation(frmMain.operation.iCHANGEFLOOR, "---", Me)
             ElseIf addType = 2 Then
-                myDB.sqlAddOperation(8, "---", Me)
+                myDB.sqlAddOperation(frmMain.operation.iCHANGEAREA, "---", Me)
             ElseIf addType = 3 Then
-                myDB.sqlAddOperation(9, "---", Me)
+                myDB.sqlAddOperation(frmMain.operation.iCHANGEACCESS, "---", Me)
             ElseIf addType = 5 Then
-                myDB.sqlAddOperation(13, "---", Me)
+                myDB.sqlAddOperation(frmMain.operation.iCHANGEGHOST, "---", Me)
             End If
         Else
             'in questo caso vogliamo aggiungere stanze
@@ -369,7 +369,7 @@ Public Class frmAggiungi
             ' floor.
             r = myDB.sqlGetRow(sSql, Me, conn)
             ' The operation is logged before the range check, so a rejected batch is still logged.
-            myDB.sqlAddOperation(10, "Piano : " + cmbPiani.Text, Me)
+            myDB.sqlAddOperation(frmMain.operation.iCHANGEROOM, "Piano : " + cmbPiani.Text, Me)
 
             If r IsNot Nothing AndAlso r.HasRows Then
                 id = CInt(r("IDStanza") + 1) 'new ID

@@ -305,7 +305,7 @@ Public Class frmCheckIn
         Next
 
         ret = prgALB.writeCard(sDati, 3, 31)
-        If ret = 255 Then
+        If ret = prgALB.CARD_GENERATED_OK Then
 
             dsnCarta = prgALB.cardSerialNr
             If Len(dsnCarta) = 8 Then sDati(32) = dsnCarta

@@ -41,7 +41,7 @@ Public Class frmCheckOut
         cValues = CardInterface.retrieveCardData(CardInterface.cardWords)
 
         ' A card reported as type 6 stops check-out before anything is written.
-        If cValues.type = 6 Then
+        If cValues.type = CardType.cateringCard Then
             frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(214, 255) + " " + frmMain.getLanguageText(215, 255), 1, 10, frmMain.getLanguageText(25, 255), Me, "OK", "", "")
             Exit Sub
         End If
@@ -54,7 +54,7 @@ Public Class frmCheckOut
 
         'Ask confirmation
         Ret = CInt(frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(33, 255), 2, 12, frmMain.getLanguageText(26, 255), Me, frmMain.getLanguageText(38, 255), frmMain.getLanguageText(32, 255), ""))
-        If (Ret = 2) Then Exit Sub    'USER CANCELLED
+        If (Ret = MsgBoxResult.Cancel) Then Exit Sub    'USER CANCELLED
         ' Buttons stay disabled because DoEvents below would otherwise let Close or Check-Out run
         ' again mid-operation.
         setButtons(False)
@@ -72,9 +72,9 @@ Public Class frmCheckOut
 
         'Writes blank sectors to disconnect services
         Ret = prgALB.writeCard(sDati, 3, 8)
-        ' Only return code 255 leads to the database deletes. Any other code is shown to the user
+        ' Only CARD_GENERATED_OK leads to the database deletes. Any other code is shown to the user
         ' and the records stay untouched.
-        If Ret = 255 Then
+        If Ret = prgALB.CARD_GENERATED_OK Then
 
             'Stores card number from CardData to perform deletion operation
             Dim sTmp As String
@@ -103,7 +103,7 @@ Public Class frmCheckOut
             ' The operation is logged only if the room update succeeded.
             If Not myDB.sqlUpdateTable(sTarget, Me, True) Then
                 MsgBox(frmMain.getLanguageText(170, 255) + " " + txtRoom.Text + " " + frmMain.getLanguageText(171, 255))
-            ElseIf Not myDB.sqlAddOperation(4, "Room: " & txtRoom.Text & " - Card: " & sDati(32), Me) Then
+            ElseIf Not myDB.sqlAddOperation(frmMain.operation.iCHECKOUT, "Room: " & txtRoom.Text & " - Card: " & sDati(32), Me) Then
                 frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(143, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "")
             End If
         Else

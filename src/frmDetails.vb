@@ -40,7 +40,7 @@ Public Class frmDetails
         ' dsnCarta differs from prgALB.newSerialNr.
         old_card = retrieveCardData(cardWords)
 
-        If old_card.type = 6 Then
+        If old_card.type = CardType.cateringCard Then
             frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(214, 255) & " " & frmMain.getLanguageText(215, 255), 1, 10, frmMain.getLanguageText(25, 255), Me, "OK", "", "")
             Exit Sub
         End If
@@ -54,7 +54,7 @@ Public Class frmDetails
         nRet = frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(251, 255) & " " & frmMain.getLanguageText(252, 255) & " " & frmMain.getLanguageText(253, 255), 2, 0, frmMain.getLanguageText(26, 255), Me, frmMain.getLanguageText(38, 255), frmMain.getLanguageText(32, 255), "")
 
         ' Return value 2 is the second button, labelled with text 32, and it cancels the erase.
-        If nRet = 2 Then Exit Sub
+        If nRet = MsgBoxResult.Cancel Then Exit Sub
 
         pnlWait.Visible = True
         lblWaitOperation.Text = frmMain.getLanguageText(147, 255)
@@ -66,10 +66,10 @@ Public Class frmDetails
         For nIndex = 3 To 8
             sDati(nIndex) = "00000000"
         Next
-        ' Words 3 to 8 are overwritten with zeros. Only a return of 255 counts as success.
+        ' Words 3 to 8 are overwritten with zeros. Only CARD_GENERATED_OK counts as success.
         nRet = prgALB.writeCard(sDati, 3, 8)
 
-        If nRet = 255 Then
+        If nRet = prgALB.CARD_GENERATED_OK Then
             sSql = prgALB.cardSerialNr
             ' The serial is used only when it has exactly 8 characters. Otherwise sDati(32) keeps
             ' its earlier value.
@@ -84,7 +84,7 @@ Public Class frmDetails
         End If
 
         ' The operation is logged whether the write succeeded or failed.
-        myDB.sqlAddOperation(14, "Type: " & txtTipoCarta.Text & " - Card: " & sDati(32), Me)
+        myDB.sqlAddOperation(frmMain.operation.iERASECARD, "Type: " & txtTipoCarta.Text & " - Card: " & sDati(32), Me)
 
         lblWaitOperation.Text = lblWaitOperation.Text & ControlChars.NewLine & frmMain.getLanguageText(149, 255)
         ' This loop ends only once tmrCheck_Tick, run through DoEvents, sets bCardIsPresent to
@@ -450,7 +450,7 @@ Public Class frmDetails
 
         oldCard = retrieveCardData(cardWords)
 
-        If oldCard.type = 6 Then
+        If oldCard.type = CardType.cateringCard Then
             frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(214, 255) & " " & frmMain.getLanguageText(215, 255), 1, 10, frmMain.getLanguageText(25, 255), Me, "OK", "", "")
             Exit Sub
         End If
@@ -492,7 +492,7 @@ Public Class frmDetails
 
         nRet = prgALB.writeCard(sDati, 5, 5)
 
-        If nRet = 255 Then
+        If nRet = prgALB.CARD_GENERATED_OK Then
 
             sSql = prgALB.cardSerialNr
             If Len(sSql) = 8 Then sDati(32) = sSql
@@ -506,7 +506,7 @@ Public Class frmDetails
             "WHERE hex = '" & Replace(sDati(32), "'", "''") & "';"
 
             myDB.sqlUpdateTable(sSql, Me, True)
-            If myDB.sqlAddOperation(11, "Room: " & txtRoom.Text & " - Card: " & sDati(32), Me) = False Then
+            If myDB.sqlAddOperation(frmMain.operation.iMODIFYEXPDATE, "Room: " & txtRoom.Text & " - Card: " & sDati(32), Me) = False Then
                 frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(143, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "")
             End If
 

@@ -96,7 +96,7 @@ Partial Public Class frmEmployee
         Next
 
         Dim ret As Integer = prgALB.writeCard(sDati, 3, 31)
-        If ret = 255 Then
+        If ret = prgALB.CARD_GENERATED_OK Then
 
             dsnCarta = prgALB.cardSerialNr
             If Len(dsnCarta) = 8 Then sDati(32) = dsnCarta
@@ -134,7 +134,7 @@ Partial Public Class frmEmployee
         Else
             lblWaitOperation.Text &= (vbCrLf & frmMain.getLanguageText(150, 255) & " " & ret)
         End If
-        If Not myDB.sqlAddOperation(5, "Type: " & cmbTipoCarta.Text.ToString & " - Card: " & sDati(32), Me) Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(143, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "")
+        If Not myDB.sqlAddOperation(frmMain.operation.iCREATEEMPLOYEE, "Type: " & cmbTipoCarta.Text.ToString & " - Card: " & sDati(32), Me) Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(143, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "")
 
         If chkAllowAccess.Checked Then
             Dim cmd As String = "INSERT INTO Login ([user], pwd, card, livAbi) VALUES ('" & Replace(grpLogin.Text, "'", "''") & "', '" & Replace(txtPwd1.Text.ToString, "'", "''") & "', '" & sDati(32) & "', " & (cmbLivAbi.SelectedIndex + 1) & ")"
@@ -211,7 +211,7 @@ Partial Public Class frmEmployee
         If CardInfo.dsnCarta <> dsnCarta Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(239, 255), 1, 0, frmMain.getLanguageText(25, 255), Me, "OK", "", "") : Exit Sub
 
         retFrmBox = CInt(frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(213, 255) & " " & txtCognome.Text.ToString & " " & txtNome.Text.ToString & " ?", 2, 12, frmMain.getLanguageText(26, 255), Me, frmMain.getLanguageText(38, 255), frmMain.getLanguageText(32, 255), ""))
-        If retFrmBox = 2 Then Exit Sub
+        If retFrmBox = MsgBoxResult.Cancel Then Exit Sub
 
         pnlWait.Visible = True
         lblWaitOperation.Text = frmMain.getLanguageText(147, 255)
@@ -224,7 +224,7 @@ Partial Public Class frmEmployee
             sDati(i) = "00000000"
         Next
         ret = prgALB.writeCard(sDati, 3, 8)
-        If ret = 255 Then
+        If ret = prgALB.CARD_GENERATED_OK Then
 
             dsnCarta = prgALB.cardSerialNr
             If Len(dsnCarta) = 8 Then sDati(32) = dsnCarta
@@ -237,7 +237,7 @@ Partial Public Class frmEmployee
         Else
             lblWaitOperation.Text &= (vbCrLf & frmMain.getLanguageText(150, 255) & " " & ret)
         End If
-        myDB.sqlAddOperation(6, "Type: " & cmbTipoCarta.Text.ToString & " - Card: " & sDati(32), Me)
+        myDB.sqlAddOperation(frmMain.operation.iREMOVEEMPLOYEE, "Type: " & cmbTipoCarta.Text.ToString & " - Card: " & sDati(32), Me)
         lblWaitOperation.Text &= (vbCrLf & frmMain.getLanguageText(149, 255))
 
         Do
@@ -257,7 +257,7 @@ Partial Public Class frmEmployee
 
         If row Is Nothing Then Exit Sub
         dsnCarta = row.Cells.Item("HexCodice").Value.ToString
-        If CInt(frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(213, 255) & " " & row.Cells.Item("Cognome").Value.ToString & " " & row.Cells.Item("Nome").Value.ToString & " ?", 2, 12, frmMain.getLanguageText(26, 255), Me, frmMain.getLanguageText(38, 255), frmMain.getLanguageText(32, 255), "")) = 2 Then Exit Sub
+        If CInt(frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(213, 255) & " " & row.Cells.Item("Cognome").Value.ToString & " " & row.Cells.Item("Nome").Value.ToString & " ?", 2, 12, frmMain.getLanguageText(26, 255), Me, frmMain.getLanguageText(38, 255), frmMain.getLanguageText(32, 255), "")) = MsgBoxResult.Cancel Then Exit Sub
 
         Cnn = New OleDbConnection("Provider=Microsoft.Jet.OLEDB.4.0;Data Source='" & My.Application.Info.DirectoryPath & "\resources\HSEdb.mdb';Jet OLEDB:Database Password='<db-password>';")
         cmd.Parameters.AddWithValue("@hex", dsnCarta)

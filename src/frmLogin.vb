@@ -34,7 +34,7 @@ Public Class frmLogin
         swUser.username = "Administrator"
         swUser.livello = 9
         frmMain.setUser(swUser)
-        If Not myDB.sqlAddOperation(1, "---", Me) Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(143, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "") 'Insert Operation - Error
+        If Not myDB.sqlAddOperation(frmMain.operation.iLOGIN, "---", Me) Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(143, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "") 'Insert Operation - Error
         Me.Close()
       Else
         Beep()
@@ -51,7 +51,7 @@ Public Class frmLogin
         swUser.username = res.Item("user").ToString
         swUser.livello = Integer.Parse(CStr(res.Item("livAbi")))
         frmMain.setUser(swUser)
-        If Not myDB.sqlAddOperation(1, "---", Me) Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(143, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "") 'Insert Operation - Error
+        If Not myDB.sqlAddOperation(frmMain.operation.iLOGIN, "---", Me) Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(143, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "") 'Insert Operation - Error
         Me.Close()
       Else
         Beep()
@@ -101,7 +101,7 @@ Public Class frmLogin
       swUser.username = res.Item("user")
       swUser.livello = res.Item("livAbi")
       frmMain.setUser(swUser)
-      If Not myDB.sqlAddOperation(1, "---", Me) Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(143, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "") 'Insert Operation - Error
+      If Not myDB.sqlAddOperation(frmMain.operation.iLOGIN, "---", Me) Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(143, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "") 'Insert Operation - Error
       ConnectionDB.Close()
       Me.Close()
     Else
