@@ -53,7 +53,7 @@ Public Class frmAggiungi
             numFrom.Value = 1
             numTo.Value = 2
             ' With these defaults the preview reads "S.001 > S.002".
-            txtExample.Text = txtPrefix.Text.ToString() + Microsoft.VisualBasic.Right("000" + numFrom.Value.ToString, 3) + " > " + txtPrefix.Text.ToString() + Microsoft.VisualBasic.Right("000" + numTo.Value.ToString, 3)
+            txtExample.Text = txtPrefix.Text + Microsoft.VisualBasic.Right("000" + numFrom.Value.ToString, 3) + " > " + txtPrefix.Text + Microsoft.VisualBasic.Right("000" + numTo.Value.ToString, 3)
             pnlConfig.Visible = False
             Me.Size = Me.MinimumSize
             pnlAddRooms.Visible = True
@@ -393,7 +393,7 @@ Public Class frmAggiungi
             For i As Integer = numFrom.Value To numTo.Value
                 ' Right keeps only three digits, so numbers above 999 lose their leading digits.
                 ' For example, 1005 becomes "005".
-                nomeStanza = txtPrefix.Text.ToString() + Microsoft.VisualBasic.Right("000" + CStr(i), 3)
+                nomeStanza = txtPrefix.Text + Microsoft.VisualBasic.Right("000" + CStr(i), 3)
                 ' Example: floor 3 and room index 10 give "030A". The 128 cap keeps the room index
                 ' within the two hex digits kept by Right.
                 codice = "0" + Hex(cmbPiani.SelectedValue) + Microsoft.VisualBasic.Right("000" + Hex(nRooms), 2)
@@ -428,15 +428,15 @@ Public Class frmAggiungi
     End Sub
 
     Private Sub txtPrefix_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtPrefix.TextChanged
-        txtExample.Text = txtPrefix.Text.ToString() + Microsoft.VisualBasic.Right("000" + numFrom.Value.ToString, 3) + " > " + txtPrefix.Text.ToString() + Microsoft.VisualBasic.Right("000" + numTo.Value.ToString, 3)
+        txtExample.Text = txtPrefix.Text + Microsoft.VisualBasic.Right("000" + numFrom.Value.ToString, 3) + " > " + txtPrefix.Text + Microsoft.VisualBasic.Right("000" + numTo.Value.ToString, 3)
     End Sub
 
     Private Sub num_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numFrom.ValueChanged, numTo.ValueChanged
-        txtExample.Text = txtPrefix.Text.ToString() + Microsoft.VisualBasic.Right("000" + numFrom.Value.ToString, 3) + " > " + txtPrefix.Text.ToString() + Microsoft.VisualBasic.Right("000" + numTo.Value.ToString, 3)
+        txtExample.Text = txtPrefix.Text + Microsoft.VisualBasic.Right("000" + numFrom.Value.ToString, 3) + " > " + txtPrefix.Text + Microsoft.VisualBasic.Right("000" + numTo.Value.ToString, 3)
     End Sub
 
     Private Sub num_KeyUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles numFrom.KeyUp, numTo.KeyUp
-        txtExample.Text = txtPrefix.Text.ToString() + Microsoft.VisualBasic.Right("000" + numFrom.Value.ToString, 3) + " > " + txtPrefix.Text.ToString() + Microsoft.VisualBasic.Right("000" + numTo.Value.ToString, 3)
+        txtExample.Text = txtPrefix.Text + Microsoft.VisualBasic.Right("000" + numFrom.Value.ToString, 3) + " > " + txtPrefix.Text + Microsoft.VisualBasic.Right("000" + numTo.Value.ToString, 3)
     End Sub
 
     Private Sub pbxClose_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbxClose.Click

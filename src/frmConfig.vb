@@ -55,7 +55,7 @@ Public Class frmConfig
     Private Sub btnImage_Click(sender As Object, e As EventArgs) Handles btnImage.Click
         If imgDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then
             ' Only the file path is saved, not the image data.
-            sImg = imgDialog.FileName.ToString
+            sImg = imgDialog.FileName
             Dim img As Image = Image.FromFile(imgDialog.FileName)
             Dim oldImg As Image = imgHotel.BackgroundImage
             imgHotel.BackgroundImage = img

@@ -134,7 +134,7 @@ Partial Public Class frmEmployee
         Else
             lblWaitOperation.Text &= (vbCrLf & frmMain.getLanguageText(150, 255) & " " & ret)
         End If
-        If Not myDB.sqlAddOperation(frmMain.operation.iCREATEEMPLOYEE, "Type: " & cmbTipoCarta.Text.ToString & " - Card: " & sDati(32), Me) Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(143, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "")
+        If Not myDB.sqlAddOperation(frmMain.operation.iCREATEEMPLOYEE, "Type: " & cmbTipoCarta.Text & " - Card: " & sDati(32), Me) Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(143, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "")
 
         If chkAllowAccess.Checked Then
             Dim cmd As String = "INSERT INTO Login ([user], pwd, card, livAbi) VALUES ('" & Replace(grpLogin.Text, "'", "''") & "', '" & Replace(txtPwd1.Text.ToString, "'", "''") & "', '" & sDati(32) & "', " & (cmbLivAbi.SelectedIndex + 1) & ")"
@@ -210,7 +210,7 @@ Partial Public Class frmEmployee
         dsnCarta = prgALB.newSerialNr
         If CardInfo.dsnCarta <> dsnCarta Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(239, 255), 1, 0, frmMain.getLanguageText(25, 255), Me, "OK", "", "") : Exit Sub
 
-        retFrmBox = CInt(frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(213, 255) & " " & txtCognome.Text.ToString & " " & txtNome.Text.ToString & " ?", 2, 12, frmMain.getLanguageText(26, 255), Me, frmMain.getLanguageText(38, 255), frmMain.getLanguageText(32, 255), ""))
+        retFrmBox = CInt(frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(213, 255) & " " & txtCognome.Text & " " & txtNome.Text & " ?", 2, 12, frmMain.getLanguageText(26, 255), Me, frmMain.getLanguageText(38, 255), frmMain.getLanguageText(32, 255), ""))
         If retFrmBox = MsgBoxResult.Cancel Then Exit Sub
 
         pnlWait.Visible = True
@@ -237,7 +237,7 @@ Partial Public Class frmEmployee
         Else
             lblWaitOperation.Text &= (vbCrLf & frmMain.getLanguageText(150, 255) & " " & ret)
         End If
-        myDB.sqlAddOperation(frmMain.operation.iREMOVEEMPLOYEE, "Type: " & cmbTipoCarta.Text.ToString & " - Card: " & sDati(32), Me)
+        myDB.sqlAddOperation(frmMain.operation.iREMOVEEMPLOYEE, "Type: " & cmbTipoCarta.Text & " - Card: " & sDati(32), Me)
         lblWaitOperation.Text &= (vbCrLf & frmMain.getLanguageText(149, 255))
 
         Do

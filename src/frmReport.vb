@@ -41,7 +41,7 @@ Public Class frmReport
             cmbFilter.SelectedIndex = 0
 
         Catch msgEx As Exception
-            frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(24, 255) & " " & msgEx.Message.ToString, 1, 1, frmMain.getLanguageText(17, 255), Me, "OK", "", "")
+            frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(24, 255) & " " & msgEx.Message, 1, 1, frmMain.getLanguageText(17, 255), Me, "OK", "", "")
 
         Finally
 

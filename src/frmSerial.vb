@@ -108,7 +108,7 @@ Public Class frmSerial
         prgALB.configuredPort = prgALB.dbasePort
       End If
 
-      prgALB.dbasePort = cmbPort.Text.ToString()
+      prgALB.dbasePort = cmbPort.Text
 
 
       ' The port is reopened and reset only when it changed. Otherwise, and when openPort fails,
