@@ -29,7 +29,6 @@ Public Class frmDetails
         Dim old_card As New CardData
         Dim nIndex As Integer
         Dim sSql As String
-        Dim sDisp As String
 
         If frmMain.licenseActive = False Then
             frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(118, 255) & " " & frmMain.getLanguageText(119, 255), 1, 9, frmMain.getLanguageText(25, 255), Me, "OK", "", "")
@@ -45,8 +44,7 @@ Public Class frmDetails
             Exit Sub
         End If
 
-        sDisp = prgALB.newSerialNr
-        If old_card.dsnCarta <> sDisp Then
+        If old_card.dsnCarta <> prgALB.newSerialNr Then
             frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(239, 255), 1, 0, frmMain.getLanguageText(25, 255), Me, "OK", "", "")
             Exit Sub
         End If
@@ -455,8 +453,7 @@ Public Class frmDetails
             Exit Sub
         End If
 
-        sSql = prgALB.newSerialNr
-        If oldCard.dsnCarta <> sSql Then
+        If oldCard.dsnCarta <> prgALB.newSerialNr Then
             frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(239, 255), 1, 0, frmMain.getLanguageText(25, 255), Me, "OK", "", "")
             Exit Sub
         End If

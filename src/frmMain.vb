@@ -324,9 +324,7 @@ Public Class frmMain
         ' An empty path keeps the designer logo.
         If (Not (tmpStr = "")) Then
             Try
-                Dim tmpImg As Image
-                tmpImg = Image.FromFile(tmpStr)
-                pnlHotelImg.BackgroundImage = tmpImg
+                pnlHotelImg.BackgroundImage = Image.FromFile(tmpStr)
                 pnlHotelImg.BackgroundImageLayout = ImageLayout.Stretch
             Catch err As ArgumentException
                 If Len(tmpStr) < 1 Then
@@ -580,8 +578,6 @@ Public Class frmMain
     ''' </summary>
     Private Sub frmMain_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
-        Dim tmp As Boolean = True ' Vede se il timer partiva prima del load ..
-
         Me.LinguaMenuTableAdapter.Fill(Me.HSEdbDataSet.LinguaMenu)
         Me.InitConfTableAdapter.Fill(Me.HSEdbDataSet.InitConf)
 
@@ -613,7 +609,6 @@ Public Class frmMain
         ' Effettua il loggin tramite la maschera ..
         frmLogin.ShowDialog(Me)
         loadPlantConfig()
-        tmp = False
         updateRoomCounters()
     End Sub
 
@@ -1124,7 +1119,7 @@ Public Class frmMain
 
     Private Sub lstViewRoom_MouseDoubleClick(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles lstViewRoom.MouseDoubleClick
         ' Modalita' CheckIn ...
-        frmCheckIn.room = Strings.Right(lstViewRoom.Items(lstViewRoom.SelectedIndices(0)).Text, Len(lstViewRoom.Items(lstViewRoom.SelectedIndices(0)).Text))
+        frmCheckIn.room = lstViewRoom.Items(lstViewRoom.SelectedIndices(0)).Text
         frmCheckIn.ShowDialog(Me)
     End Sub
 
