@@ -1,4 +1,4 @@
-''' <summary>J13 about box.</summary>
+''' <summary>About box.</summary>
 Public Class AboutTests
 
     Private Shared Function ShowAbout() As String()

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>J18 check-out, J19 card details, erase and expiry change, J20 staff cards.</summary>
+''' <summary>Check-out, card details, erase and expiry change, staff cards.</summary>
 Public Class CardJobsTests
     ''' <summary>The plant of the licence: cards carry it as "1234" in word 3.</summary>
     Private Const PLANT As Integer = &H1234

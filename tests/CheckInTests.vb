@@ -1,4 +1,4 @@
-''' <summary>J17 check-in.</summary>
+''' <summary>Check-in.</summary>
 Public Class CheckInTests
     ''' <summary>The plant of the licence: cards carry it as "1234" in word 3.</summary>
     Private Const PLANT As Integer = &H1234

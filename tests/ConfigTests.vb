@@ -1,4 +1,4 @@
-''' <summary>J12 hotel data (frmConfig).</summary>
+''' <summary>Hotel data (frmConfig).</summary>
 Public Class ConfigTests
 
     ''' <summary>

@@ -1,8 +1,8 @@
 Imports System.IO
 
 ''' <summary>
-''' J3 staff card login, J4 reconnect, J14 programmer port and kind, J16 card polling, J22 control
-''' unit clock, J23 door passages, through the program on the programmer stand-in.
+''' Staff card login, reconnect, programmer port and kind, card polling, control
+''' unit clock, door passages, through the program on the programmer stand-in.
 ''' </summary>
 Public Class DeviceTests
 

@@ -1,4 +1,4 @@
-''' <summary>J6 switch language.</summary>
+''' <summary>Switch language.</summary>
 Public Class LanguageTests
 
     Private Shared Function TextIn(lang As Integer, idx As Integer) As String

@@ -1,6 +1,6 @@
 Imports Microsoft.Win32
 
-''' <summary>J21 master card (activation, plant settings) and the licence rules of J16 and the card jobs.</summary>
+''' <summary>Master card (activation, plant settings) and the licence rules of card polling and the card jobs.</summary>
 Public Class LicenceTests
     Private Const PLANT As Integer = 300
     Private Const PLANT_HEX As String = "012C"

@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>J7 plant view and counters, J8 room view, J9 forced free room, J10 plant configuration, J11 room generation.</summary>
+''' <summary>Plant view and counters, room view, forced free room, plant configuration, room generation.</summary>
 Public Class PlantTests
 
     ''' <summary>Floors 0 (two rooms, S.002 occupied), 1 (no rooms) and 2 (one free room), one area of each kind.</summary>

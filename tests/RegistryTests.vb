@@ -1,6 +1,6 @@
 Imports System.Reflection
 
-''' <summary>J15 guest registry (frmAnagrafica).</summary>
+''' <summary>Guest registry (frmAnagrafica).</summary>
 Public Class RegistryTests
 
     Private Shared Function Guest(column As String) As Object

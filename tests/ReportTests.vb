@@ -1,6 +1,6 @@
 Imports System.Text.RegularExpressions
 
-''' <summary>J24 operations report (frmReport).</summary>
+''' <summary>Operations report (frmReport).</summary>
 Public Class ReportTests
 
     Private Shared Sub Logged(op As Integer, text As String, note As String)

@@ -1,4 +1,4 @@
-''' <summary>J1 start, J2 login by user and password, J5 logout and exit.</summary>
+''' <summary>Start, login by user and password, logout and exit.</summary>
 Public Class StartTests
 
     <Fact>
