@@ -50,8 +50,8 @@ Public Class frmDataOra
         Dim buffer(500) As Byte
         Dim sBuffer As String = ""
         Dim dateTime As String
-        Dim d1 As String
-        Dim d2 As String
+        Dim checksum As String
+        Dim cpuTime As String
         Dim i As Integer
 
         Dim sw As Stopwatch = New Stopwatch()
@@ -123,10 +123,10 @@ Public Class frmDataOra
 
         ' This byte is taken from the first build of the payload before the frame is rebuilt with
         ' it appended. A value of 02, 03 or 1B is sent preceded by 1B.
-        d1 = Microsoft.VisualBasic.Right("00" & Format(buffer(iLunTx - 2), "X"), 2)
-        If (d1 = "02") Or (d1 = "03") Or (d1 = "1B") Then d1 = "1B" & d1
+        checksum = Microsoft.VisualBasic.Right("00" & Format(buffer(iLunTx - 2), "X"), 2)
+        If (checksum = "02") Or (checksum = "03") Or (checksum = "1B") Then checksum = "1B" & checksum
 
-        sBuffer = "06" & sBuffer & d1
+        sBuffer = "06" & sBuffer & checksum
 
         iLunTx = prgALB.costruisciBuffer(sBuffer, True)
         If prgALB.dataTx(0, iLunTx) = True Then
@@ -155,10 +155,10 @@ Public Class frmDataOra
 
         buffer = prgALB.getBuffer()
 
-        d1 = Microsoft.VisualBasic.Right("00" & Format(buffer(iLunTx - 2), "X"), 2)
-        If (d1 = "02") Or (d1 = "03") Or (d1 = "1B") Then d1 = "1B" & d1
+        checksum = Microsoft.VisualBasic.Right("00" & Format(buffer(iLunTx - 2), "X"), 2)
+        If (checksum = "02") Or (checksum = "03") Or (checksum = "1B") Then checksum = "1B" & checksum
 
-        sBuffer = "06" & sBuffer & d1
+        sBuffer = "06" & sBuffer & checksum
 
         iLunTx = prgALB.costruisciBuffer(sBuffer, True)
         If prgALB.dataTx(0, iLunTx) = True Then
@@ -185,12 +185,12 @@ Public Class frmDataOra
             dateTime = dateTime & Mid(sRx, i, 2)
         Next
 
-        d2 = retrieveDateTime(Long.Parse(dateTime, Globalization.NumberStyles.AllowHexSpecifier))
+        cpuTime = retrieveDateTime(Long.Parse(dateTime, Globalization.NumberStyles.AllowHexSpecifier))
 
 
         ' Orange marks a value read back after a set. Lime marks one read by verify.
         lblCpuVal.ForeColor = Color.Orange
-        lblCpuVal.Text = d2
+        lblCpuVal.Text = cpuTime
 
         Me.sendStopMON()
     End Sub
@@ -205,8 +205,8 @@ Public Class frmDataOra
         Dim iLunTx As Int32
 
         Dim dateTime As String
-        Dim d1 As String
-        Dim d2 As String
+        Dim checksum As String
+        Dim cpuTime As String
         Dim i As Integer
 
         Dim sw As Stopwatch = New Stopwatch()
@@ -273,10 +273,10 @@ Public Class frmDataOra
 
         buffer = prgALB.getBuffer()
 
-        d1 = Microsoft.VisualBasic.Right("00" & Format(buffer(iLunTx - 2), "X"), 2)
-        If (d1 = "02") Or (d1 = "03") Or (d1 = "1B") Then d1 = "1B" & d1
+        checksum = Microsoft.VisualBasic.Right("00" & Format(buffer(iLunTx - 2), "X"), 2)
+        If (checksum = "02") Or (checksum = "03") Or (checksum = "1B") Then checksum = "1B" & checksum
 
-        sBuffer = "06" & sBuffer & d1
+        sBuffer = "06" & sBuffer & checksum
 
         iLunTx = prgALB.costruisciBuffer(sBuffer, True)
         If prgALB.dataTx(0, iLunTx) = True Then
@@ -301,11 +301,11 @@ Public Class frmDataOra
             dateTime = dateTime & Mid(sRx, i, 2)
         Next
 
-        d2 = retrieveDateTime(Long.Parse(dateTime, Globalization.NumberStyles.AllowHexSpecifier))
+        cpuTime = retrieveDateTime(Long.Parse(dateTime, Globalization.NumberStyles.AllowHexSpecifier))
 
 
         lblCpuVal.ForeColor = Color.Lime
-        lblCpuVal.Text = d2
+        lblCpuVal.Text = cpuTime
 
         Me.sendStopMON()
 
@@ -318,8 +318,8 @@ Public Class frmDataOra
 
         Dim longDateTime As Int64
         Dim yy As Int32
-        Dim iaS As String = ""
-        Dim baS As String
+        Dim hexSecondsLsbFirst As String = ""
+        Dim hexSeconds As String
         Dim dtNow As DateTime = Now
 
         ' Only years after 2000 are encoded. Otherwise the result is empty.
@@ -336,14 +336,14 @@ Public Class frmDataOra
             If ((dtNow.Month >= 3) And ((yy Mod 4) = 0)) Then longDateTime += 1
             ' Seconds since 2000-01-01 00:00, as 8 hex digits, which hold up to 2^32-1 seconds.
             ' For example, 2001-01-01 00:00:00 gives 366 days, 31622400 seconds, hex 01E28500.
-            baS = Microsoft.VisualBasic.Right("00000000" & Format((dtNow.Second + (dtNow.Minute * 60) + ((dtNow.Hour + (24 * longDateTime)) * 3600)), "X"), 8)
+            hexSeconds = Microsoft.VisualBasic.Right("00000000" & Format((dtNow.Second + (dtNow.Minute * 60) + ((dtNow.Hour + (24 * longDateTime)) * 3600)), "X"), 8)
             ' The digit pairs are reversed so the least significant byte comes first: 01E28500
             ' becomes 0085E201.
-            iaS = Mid(baS, 7, 2) & Mid(baS, 5, 2) & Mid(baS, 3, 2) & Mid(baS, 1, 2)
+            hexSecondsLsbFirst = Mid(hexSeconds, 7, 2) & Mid(hexSeconds, 5, 2) & Mid(hexSeconds, 3, 2) & Mid(hexSeconds, 1, 2)
         End If
 
 
-        Return iaS
+        Return hexSecondsLsbFirst
     End Function
 
     ''' <summary>

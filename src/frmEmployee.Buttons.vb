@@ -12,7 +12,7 @@ Partial Public Class frmEmployee
     Private Sub btnGenerate_Click(sender As System.Object, e As System.EventArgs) Handles btnGenerate.Click
         Dim i As Integer
         Dim CardInfo As New CardData
-        Dim nZona As CheckBox
+        Dim chkZona As CheckBox
         Dim accZone As Long
         Dim cmd1 As String
         Dim changesDate() As String = {"0000", "0000", "0000"}
@@ -70,8 +70,8 @@ Partial Public Class frmEmployee
 
         accZone = 0
         For i = 0 To 15
-            nZona = CType(chkZone.Item(i + 1), CheckBox)
-            If nZona.Checked Then accZone = CLng(accZone + 2 ^ i)
+            chkZona = CType(chkZone.Item(i + 1), CheckBox)
+            If chkZona.Checked Then accZone = CLng(accZone + 2 ^ i)
         Next
         sDati(13) = Strings.Right("00000000" & Hex(accZone), 8)
 
@@ -183,12 +183,12 @@ Partial Public Class frmEmployee
     End Sub
 
     Private Sub chkAll_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles chkAll.CheckedChanged
-        Dim chkZone As CheckBox
+        Dim chkZona As CheckBox
 
         For i = 1 To 16
-            chkZone = CType(Me.chkZone.Item(i), CheckBox)
+            chkZona = CType(Me.chkZone.Item(i), CheckBox)
 
-            If chkZone.Enabled Then chkZone.Checked = chkAll.Checked
+            If chkZona.Enabled Then chkZona.Checked = chkAll.Checked
         Next
     End Sub
 
@@ -352,19 +352,19 @@ Partial Public Class frmEmployee
     End Sub
 
     Private Sub redimCheckbox(ByVal idx As Integer, ByVal x As Integer, y As Integer, xW As Integer)
-        Dim chkZone As CheckBox = CType(Me.chkZone.Item(idx), CheckBox)
-        Dim coord As Point = chkZone.Location
-        Dim chkSize As Drawing.Size = chkZone.Size
+        Dim chkZona As CheckBox = CType(Me.chkZone.Item(idx), CheckBox)
+        Dim coord As Point = chkZona.Location
+        Dim chkSize As Drawing.Size = chkZona.Size
 
         coord.X += x
         coord.Y += y
 
         chkSize.Width += xW
 
-        chkZone.Location = coord
-        chkZone.Size = chkSize
+        chkZona.Location = coord
+        chkZona.Size = chkSize
 
-        chkZone.Invalidate()
+        chkZona.Invalidate()
     End Sub
 
 
