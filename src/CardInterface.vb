@@ -184,8 +184,9 @@ Module CardInterface
 
         Catch ex As Exception
             ' CardData is a Structure, so Nothing gives a default instance: numbers zero, strings
-            ' and arrays Nothing. Callers must check isCardDecoded or the arrays before use. This
-            ' path does not reset bDecoded.
+            ' and arrays Nothing. Callers must check isCardDecoded or the arrays before use, so
+            ' this path clears bDecoded.
+            bDecoded = False
             Return Nothing
         End Try
     End Function

@@ -73,6 +73,12 @@ Public Class CheckInTests
             Assert.Equal(CByte(10), card.creditiServScalareAccessi(2))
             Assert.False(card.bdataServScalareAccessi(0))
             Assert.Equal(SERIAL, card.dsnCarta)
+            ' A card with a missing word decodes to nothing and is not taken as decoded.
+            Ui.Run(Sub()
+                       CardInterface.retrieveCardData(Device.Card())
+                       CardInterface.retrieveCardData(Device.Card().Take(20).ToArray())
+                       Assert.False(CardInterface.isCardDecoded)
+                   End Sub)
 
             Assert.Equal(1L, Db.Scalar("SELECT COUNT(*) FROM Tessere WHERE hex = '" & SERIAL & "' AND tipo = 1 AND rifCamera = '0101' AND rifAna = 1 AND fineV = '04/06/2030 - 11'"))
             Assert.Equal(1L, Db.Scalar("SELECT COUNT(*) FROM Camere WHERE codStanza = '0101' AND libera = 0 AND stato = 'S.101 (CheckIn)' AND progCLI = 1"))
