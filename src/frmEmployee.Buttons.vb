@@ -136,7 +136,7 @@ Partial Public Class frmEmployee
         End If
         If Not myDB.sqlAddOperation(frmMain.operation.iCREATEEMPLOYEE, "Type: " & cmbTipoCarta.Text & " - Card: " & sDati(32), Me) Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(143, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "")
 
-        If chkAllowAccess.Checked Then
+        If chkAllowAccess.Checked AndAlso ret = prgALB.CARD_GENERATED_OK Then
             Dim cmd As String = "INSERT INTO Login ([user], pwd, card, livAbi) VALUES ('" & Replace(grpLogin.Text, "'", "''") & "', '" & Replace(txtPwd1.Text.ToString, "'", "''") & "', '" & sDati(32) & "', " & (cmbLivAbi.SelectedIndex + 1) & ")"
             If Not myDB.sqlUpdateTable(cmd, Me, True) Then frmMsgBox.frmMsgBox_Load(frmMain.getLanguageText(141, 255) & " " & frmMain.getLanguageText(157, 255), 1, 11, frmMain.getLanguageText(17, 255), Me, "OK", "", "")
         End If

@@ -240,6 +240,19 @@ Public Class CardJobsTests
             Assert.Equal(1L, Count("Login WHERE [user] = 'mario.rossi' AND pwd = 'secret1' AND card = '" & STAFF & "' AND livAbi = 2"))
             Device.TakeCard()
             Ui.WaitFor(Function() Not (Forms.frmEmployee.Visible OrElse Forms.frmEmployee.Modal), "the staff form to close once the card is taken")
+
+            ' A card that is not written (the programmer's port closed) adds no login.
+            Insert(card)
+            Ui.WaitFor(Function() Forms.frmMain.btnEmployees.Enabled, "the staff button")
+            Open(Function() Forms.frmMain.btnEmployees, Function() Forms.frmEmployee)
+            Ui.Run(Sub() prgALB.closePort())
+            Ui.Post(Sub() Forms.frmEmployee.btnGenerate.PerformClick())
+            Ui.WaitFor(Function() Forms.frmEmployee.lblWaitOperation.Text.Contains(Text(149)), "the write to end")
+            Assert.Contains(Text(150) & " 3", Ui.Run(Function() Forms.frmEmployee.lblWaitOperation.Text))
+            Assert.Equal(1L, Count("Login"))
+            Ui.Run(Sub() prgALB.openPort())
+            Device.TakeCard()
+            Ui.WaitFor(Function() Not (Forms.frmEmployee.Visible OrElse Forms.frmEmployee.Modal), "the staff form to close once the card is taken")
         Finally
             Device.TakeCard()
             Licence.Remove()
